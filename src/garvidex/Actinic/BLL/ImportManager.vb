@@ -1,0 +1,217 @@
+Imports System.IO
+Imports peldeTro.garvidex.Actinic.BLL
+Imports peldeTro.garvidex.Actinic.BOL
+Imports peldeTro.garvidex.Actinic.DAL
+Imports System.Data.OleDb
+
+Namespace garvidex.Actinic.BLL
+    ''' <summary>
+    ''' prodList and secList are shared and are not cleared in this class, so products from earlier
+    ''' runs in the same process stay in the list.
+    ''' </summary>
+    Public Class ImportManager
+
+        Public Shared prodList As New ProductList
+        Public Shared secList As New SectionList
+
+        ''' <summary>
+        ''' The order is: check the file, read its rows, check the database, build the products,
+        ''' then save them. Building the products already writes sections, and End stops the whole
+        ''' application, not just the import.
+        ''' </summary>
+        Public Shared Function RunGalleviaImport(ByVal mainForm As ActinicImporterModalPopupProgressForm) As String
+            'validate csvfile
+
+            Dim csvFile As String = ActinicImporterForm.tbCSVfile.Text
+            Dim myDatabaseManager As DatabaseManager = ActinicImporterForm.myDatabaseManager
+
+            If Not checkFileContents(csvFile) Then
+                MsgBox("Error with the CSV file.Please check the format")
+                End
+            End If
+
+            Dim myArrayList As New ArrayList
+
+            ' The extension test is case-sensitive, so ".CSV" goes to the spreadsheet reader.
+            If csvFile.EndsWith(".csv") Then
+                myArrayList = ConvertCSVToArray(csvFile)
+            Else
+                myArrayList = ConvertXLSToArray(csvFile)
+            End If
+
+            'validate mydatabase
+            If Not myDatabaseManager.CheckDatabaseConnection() Then
+                MsgBox("Error with the database connection. Please check again")
+                End
+            End If
+
+            'import the data here
+            ConvertArrayToProductList(myDatabaseManager.ConnString, myArrayList)
+
+            For Each p As Product In prodList
+                ' Save returns the new product's id. Each property's sContentID is set to that id
+                ' before saving, so properties must be saved after their product.
+                Dim prodId As String = ProductManager.Save(myDatabaseManager.ConnString, p)
+                For Each u As UserDefinedProperty In p.UDPList
+                    u.sContentID = prodId
+                    UserDefinedPropertyManager.Save(myDatabaseManager.ConnString, u)
+                Next
+
+            Next
+            Return "Success"
+        End Function
+
+        ''' <summary>
+        ''' Skips the first line as the header and splits on every comma without handling quotes, so
+        ''' a quoted field that contains a comma shifts all later columns. An empty file gives an
+        ''' empty list.
+        ''' </summary>
+        Public Shared Function ConvertCSVToArray(ByVal CSVFile As String) As ArrayList
+            'gateway to convert a csv file into an array
+            ConvertCSVToArray = New ArrayList
+            Dim objReader As System.IO.StreamReader
+            objReader = New System.IO.StreamReader(CSVFile)
+            Dim strLine As String
+            Dim myArray() As String
+            strLine = objReader.ReadLine 'skip first row as it contains the headers
+
+            Do While Not objReader.EndOfStream
+                strLine = objReader.ReadLine
+                myArray = strLine.Split(",")
+                ConvertCSVToArray.Add(myArray)
+            Loop
+            Return ConvertCSVToArray
+        End Function
+
+        Public Shared Function ConvertXLSToArray(ByVal CLSFile As String) As ArrayList
+            ConvertXLSToArray = New ArrayList
+            Dim myFile As String
+            myFile = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\ExcelData1.xls;Extended Properties=""Excel 8.0;HDR=YES"""
+            Dim objConn As New OleDbConnection(myFile)
+            objConn.Open()
+
+            Dim objCmdSelect As New OleDbCommand("Select * From [Sheet1$]", objConn) ' use the [] to surround the "Sheet1$"
+            Dim objDR As OleDbDataReader = objCmdSelect.ExecuteReader()
+
+            Dim row As DataRow
+            While objDR.Read()
+                For Each row In objDR
+                    ConvertXLSToArray.Add(row.ItemArray)
+                Next
+            End While
+
+            objDR.Close()
+            objConn.Close()
+            Return ConvertXLSToArray
+
+        End Function
+
+        ''' <summary>
+        ''' Each row needs at least 38 fields (indexes 0 to 37). Rows with an empty column 1 are
+        ''' skipped but still count toward progress.
+        ''' </summary>
+        Public Shared Sub ConvertArrayToProductList(ByVal myConnectionstring As String, ByVal anArrayList As ArrayList)
+
+            Dim fCount As Integer = 0
+
+            For Each myArray() As String In anArrayList
+                If myArray(1) <> "" Then
+                    Dim aProduct As New Product
+
+                    Dim aSection As New Section
+                    Dim nParentID As Integer = 0
+
+                    ' Columns 0, 1 and 2 form a three-level section path. Each level is saved
+                    ' under the id returned for the level above, starting from parent 0.
+                    nParentID = SectionManager.Save(myConnectionstring, New Section(myArray(0), nParentID, ""))
+                    nParentID = SectionManager.Save(myConnectionstring, New Section(myArray(1), nParentID, ""))
+                    nParentID = SectionManager.Save(myConnectionstring, New Section(myArray(2), nParentID, ""))
+
+                    ' The product goes into the deepest of the three sections.
+                    aProduct.nParentSectionID = nParentID
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65954, myArray(3), myArray(4), 7, "N"))
+                    aProduct.ShortDescription = myArray(4)
+
+                    aProduct.ProductReference = myArray(5)
+                    If myArray(6) = "" Then
+                        aProduct.Price = 0
+                    Else
+                        ' CInt rounds to the nearest even number, e.g. "12.5" gives 12 and "13.5"
+                        ' gives 14. Non-numeric text throws.
+                        aProduct.Price = CInt(myArray(6))
+                    End If
+
+                    aProduct.FullDescription = myArray(13)
+
+                    aProduct.ImageFileName = myArray(32)
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65961, myArray(11), aProduct.ProductReference, 7, "N"))
+
+                    'extra info
+                    aProduct.UDPList.Add(New UserDefinedProperty(65967, myArray(12), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(65967, myArray(13), aProduct.ProductReference, 7, "N"))
+
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65958, myArray(15), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(65966, myArray(16), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(65962, myArray(17), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(65964, myArray(18), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(65971, myArray(19), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66259, myArray(20), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66260, myArray(21), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66261, myArray(22), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66262, myArray(23), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66263, myArray(24), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66264, myArray(25), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66265, myArray(26), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66266, myArray(27), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66267, myArray(28), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66268, myArray(29), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66269, myArray(30), aProduct.ProductReference, 7, "N"))
+                    aProduct.UDPList.Add(New UserDefinedProperty(66270, myArray(31), aProduct.ProductReference, 7, "N"))
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65982, myArray(32), aProduct.ProductReference, 7, "N")) ' image URL
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65983, myArray(33), aProduct.ProductReference, 7, "N")) ' image URL
+                    aProduct.UDPList.Add(New UserDefinedProperty(65984, myArray(34), aProduct.ProductReference, 7, "N")) ' image URL
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65954, myArray(36), aProduct.ProductReference, 7, "N"))
+
+                    aProduct.UDPList.Add(New UserDefinedProperty(65955, myArray(37), aProduct.ProductReference, 7, "N"))
+
+                    prodList.Add(aProduct)
+
+                End If
+                ' Cancellation is checked after each row. Return leaves only this sub, so
+                ' RunGalleviaImport still saves the products already in prodList, and the sections
+                ' already written remain.
+                If MainForm.BackgroundWorker1.CancellationPending Then
+                    MainForm.BackgroundWorker1.CancelAsync()
+                    Return
+                Else
+                    ' The percentage is taken before fCount is incremented, so 4 rows report 0,
+                    ' 25, 50 and 75.
+                    MainForm.BackgroundWorker1.ReportProgress(CInt(fCount / anArrayList.Count * 100))
+                    fCount += 1
+                End If
+            Next
+
+        End Sub
+
+        ''' <summary>
+        ''' Returns True only when the path is an existing file. A directory gives False, and the
+        ''' contents are not read.
+        ''' </summary>
+        Public Shared Function checkFileContents(ByVal csvFile) As Boolean
+            checkFileContents = False
+
+            'check if file is exist
+            If File.Exists(csvFile) Then
+                checkFileContents = True
+            End If
+
+        End Function
+
+    End Class
+End Namespace

@@ -1,0 +1,124 @@
+Imports Microsoft.VisualBasic
+Imports System
+Imports System.Collections.Generic
+
+Namespace garvidex.Actinic.BLL
+
+
+	''' <summary>
+	''' Shared helpers over DAL.RelatedProductDB. They mirror AlsoBoughtManager, with the same
+	''' ordering rules for bulk inserts.
+	''' </summary>
+	Public Class RelatedProductManager
+        ''' <summary>
+        ''' First clears the links of every toList reference, then links each toList reference to
+        ''' each fromList reference, skipping a reference paired with itself. Returns the number of
+        ''' successful inserts.
+        ''' </summary>
+        Shared Function ClearAndAddNewProducts(ByVal myConnectionString As String, ByVal fromList As List(Of String), ByVal toList As List(Of String)) As Integer
+            Dim AddCount As Integer = 0
+            DeleteForProducts(myConnectionString, toList)
+            For Each prodRefFrom As String In fromList
+                ' Order restarts at 0 for each fromList reference and advances only after a
+                ' successful insert. With toList [A, B, C] and fromList [B], A gets 0 and C gets
+                ' 1.
+                Dim order As Integer = 0
+                For Each prodRef As String In toList
+                    If Not prodRefFrom.Equals(prodRef) Then
+                        ' An exception from one insert is swallowed so the remaining pairs are
+                        ' still tried. That pair neither advances the order nor adds to the count.
+                        Try
+                            If Insert(myConnectionString, New BOL.RelatedProduct(prodRef, prodRefFrom, order)) Then
+                                order = order + 1
+                                AddCount = AddCount + 1
+                            End If
+                        Catch ex As Exception
+                        End Try
+                    End If
+                Next
+            Next
+            Return AddCount
+        End Function
+        ''' <summary>
+        ''' Adds links without deleting existing ones, using the same pairing and self-skip as
+        ''' ClearAndAddNewProducts.
+        ''' </summary>
+        Shared Function AppendNewProducts(ByVal myConnectionString As String, ByVal fromList As List(Of String), ByVal toList As List(Of String)) As Integer
+            Dim AddCount As Integer = 0
+            For Each prodRefFrom As String In fromList
+                Dim relatedproductList As BOL.RelatedProductList
+                relatedproductList = GetListByProductRef(prodRefFrom, myConnectionString)
+                Dim order As Integer = 0
+                ' Order starts one past the nOrder of the last entry returned for the fromList
+                ' reference, or at 0 if there is none. A last nOrder of 4 gives 5, 6, and so on.
+                If relatedproductList.Count > 0 Then
+                    order = relatedproductList.Item(relatedproductList.Count - 1).nOrder + 1
+                End If
+                For Each prodRef As String In toList
+                    If Not prodRefFrom.Equals(prodRef) Then
+                        Try
+                            If Insert(myConnectionString, New BOL.RelatedProduct(prodRef, prodRefFrom, order)) Then
+                                order = order + 1
+                                AddCount = AddCount + 1
+                            End If
+                        Catch ex As Exception
+                        End Try
+                    End If
+                Next
+            Next
+            Return AddCount
+        End Function
+		Shared Function GetList(ByVal myConnectionString As String) As BOL.RelatedProductList
+			Return DAL.RelatedProductDB.GetList(myConnectionString)
+		End Function
+		Shared Function GetListByProductRef(ByVal prodRef As String, ByVal myConnectionString As String) As BOL.RelatedProductList
+			Return DAL.RelatedProductDB.GetListbyProduct(myConnectionString, prodRef)
+		End Function
+#Region " CRUD methods "
+
+		Shared Function GetItem(ByVal myConnectionString As String, ByVal nID As Integer) As BOL.RelatedProduct
+			Return DAL.RelatedProductDB.GetItem(myConnectionString, nID)
+		End Function
+
+		Shared Function Update(ByVal myConnectionString As String, ByVal aRelatedProduct As BOL.RelatedProduct) As Boolean
+			Return DAL.RelatedProductDB.Update(myConnectionString, aRelatedProduct)
+		End Function
+
+		Shared Function Insert(ByVal myConnectionString As String, ByVal aRelatedProduct As BOL.RelatedProduct) As Boolean
+			Return DAL.RelatedProductDB.Insert(myConnectionString, aRelatedProduct)
+		End Function
+
+		Shared Function DeleteForProduct(ByVal myConnectionString As String, ByVal sProdRef As String) As Boolean
+			Return DAL.RelatedProductDB.DeleteForProduct(myConnectionString, sProdRef)
+		End Function
+
+#End Region
+
+		''' <summary>
+		''' Each reference is deleted in turn, and per-reference results are not combined, so this
+		''' always returns True.
+		''' </summary>
+		Shared Function DeleteForProducts(ByVal myConnectionString As String, ByVal sProdRef As List(Of String)) As Boolean
+			For Each prodRef As String In sProdRef
+				DAL.RelatedProductDB.DeleteForProduct(myConnectionString, prodRef)
+			Next
+			Return True
+		End Function
+
+		Shared Function InsertProducts(ByVal conn As String, ByVal prodref As String, ByVal prodList As BOL.ProductList) As Integer
+			Dim AddCount As Integer = 0
+			For Each p As BOL.Product In prodList
+				' Keeps only the text after the first "!", so "A!B12" becomes "B12". With no "!",
+				' the whole reference is kept.
+				Dim ProductReference As String = p.ProductReference.Substring(p.ProductReference.IndexOf("!") + 1)
+				' The order value is the product's position in prodList.
+				Dim relatedProductItem As New BOL.RelatedProduct(prodref, ProductReference, prodList.IndexOf(p))
+				If Insert(conn, relatedProductItem) Then
+					AddCount = AddCount + 1
+				End If
+			Next
+			Return AddCount
+		End Function
+
+	End Class
+End Namespace
