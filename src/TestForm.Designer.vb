@@ -56,8 +56,8 @@ Partial Class TestForm
         Me.Name = "TestForm"
         Me.Controls.SetChildIndex(Me.cbversions, 0)
         Me.Controls.SetChildIndex(Me.cbSites, 0)
-        Me.Controls.SetChildIndex(Me.btnProcess, 0)
-        Me.Controls.SetChildIndex(Me.btnCancel, 0)
+        Me.pnlTopControls.Controls.SetChildIndex(Me.btnProcess, 0)
+        Me.pnlTopControls.Controls.SetChildIndex(Me.btnCancel, 0)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -73,4 +73,21 @@ Public Enum ActinicSoftwareVersion
     Catalog13
     Catalog14
 End Enum
+
+''' <summary>
+''' nContentLevel values written to UserDefinedProperties. Product is 2, the level the
+''' CustomisedManager routines pass to CreateUpdateBynVariableID for product values. These are
+''' not the UDVContentLevel numbers (there Product is 3).
+''' </summary>
+Public Enum UserDefindPropertyLevels
+    Product = 2
+End Enum
+
+''' <summary>
+''' Order payment states as compared with Order.nPaymentStatus. Success is 10, the value the
+''' order queries take as a complete payment (PaymentStatus.FullPaymentReceived).
+''' </summary>
+Public Enum PaymentStatusType As Integer
+    Success = 10
+End Enum
 End Namespace
