@@ -1,0 +1,46 @@
+Imports System.IO
+Imports System.Data.Odbc
+
+''' <summary>
+''' A site made by stubs/makesite.sh in a temp folder and chosen as File &gt; Choose Site would
+''' choose it (My.Settings.DatabaseFile and ActinicVersion), with SQL to put data in it.
+''' </summary>
+Friend Class TestSite
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "peldeTro-" & Guid.NewGuid.ToString("N"))
+    Public ReadOnly Manager As DatabaseManager
+
+    Sub New(Optional ByVal version As String = "2014")
+        Dim script As String = Path.Combine(Environment.GetEnvironmentVariable("ODBCSYSINI"), "makesite.sh")
+        Dim start As New ProcessStartInfo("sh", String.Format("""{0}"" ""{1}"" Shop {2}", script, Folder, version)) With {.UseShellExecute = False}
+        Using p As Process = Process.Start(start)
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("makesite.sh failed")
+        End Using
+        peldeTro.My.MySettings.Default.DatabaseFile = Folder
+        peldeTro.My.MySettings.Default.ActinicVersion = version
+        Manager = New DatabaseManager(Folder & "\ActinicCatalog.mdb")
+    End Sub
+
+    ''' <summary>Runs statements separated by ";" on the site's catalogue.</summary>
+    Sub Exec(ByVal sql As String)
+        Using conn As New OdbcConnection(Manager.ConnString)
+            conn.Open()
+            For Each statement As String In sql.Split(";"c)
+                If statement.Trim <> "" Then
+                    Using cmd As New OdbcCommand(statement, conn)
+                        cmd.ExecuteNonQuery()
+                    End Using
+                End If
+            Next
+        End Using
+    End Sub
+
+    Function Scalar(ByVal sql As String) As Object
+        Using conn As New OdbcConnection(Manager.ConnString)
+            conn.Open()
+            Using cmd As New OdbcCommand(sql, conn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Class
