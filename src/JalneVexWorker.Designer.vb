@@ -91,7 +91,7 @@ Partial Class JalneVexWorker
         '
         'JalneVexWorker
         '
-        Me.ClientSize = New System.Drawing.Size(514, 387)
+        Me.ClientSize = New System.Drawing.Size(514, 260)
         Me.Controls.Add(Me.gbSectionType)
         Me.Controls.Add(Me.tbSectionID)
         Me.Controls.Add(Me.lblSectionID)

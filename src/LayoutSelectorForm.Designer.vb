@@ -83,7 +83,7 @@ Partial Class LayoutSelectorForm
         '
         'LayoutSelectorForm
         '
-        Me.ClientSize = New System.Drawing.Size(514, 387)
+        Me.ClientSize = New System.Drawing.Size(514, 260)
         Me.Controls.Add(Me.gbLayouts)
         Me.Name = "LayoutSelectorForm"
         Me.Text = "SellerDeck Layout Reset"

@@ -74,16 +74,16 @@ Partial Class SellerDeckGoogleBaseTool
         '
         Me.lblInstructions.Location = New System.Drawing.Point(12, 4)
         Me.lblInstructions.Name = "lblInstructions"
-        Me.lblInstructions.Size = New System.Drawing.Size(590, 36)
+        Me.lblInstructions.Size = New System.Drawing.Size(585, 36)
         Me.lblInstructions.TabIndex = 0
         Me.lblInstructions.Text = "Type or paste (Ctrl+V) product codes into the first column and their values into the others." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In the top row choose the variable each column sets; Process saves the values."
         '
         'btnRemoveDuplicates
         '
         Me.btnRemoveDuplicates.Enabled = False
-        Me.btnRemoveDuplicates.Location = New System.Drawing.Point(620, 8)
+        Me.btnRemoveDuplicates.Location = New System.Drawing.Point(605, 8)
         Me.btnRemoveDuplicates.Name = "btnRemoveDuplicates"
-        Me.btnRemoveDuplicates.Size = New System.Drawing.Size(145, 23)
+        Me.btnRemoveDuplicates.Size = New System.Drawing.Size(165, 23)
         Me.btnRemoveDuplicates.TabIndex = 1
         Me.btnRemoveDuplicates.Text = "Remove duplicate values"
         Me.btnRemoveDuplicates.UseVisualStyleBackColor = True

@@ -61,28 +61,57 @@ Public Class SellerDeckGoogleBaseTool
         End Try
     End Sub
 
-#Region "Mono combo box cells"
-    ' Under Mono a DataGridViewComboBoxCell ignores ValueMember: it keeps the text it shows (the
-    ' variable's name) as its value, and the first time it fills its editing control that control
+#Region "Variable combo box cells"
+    ' Under Mono a DataGridViewComboBoxCell does not work with ValueMember: it keeps the text it
+    ' shows (the variable's name) as its value, it does not commit a pick, it leaves its editing
+    ' control showing the last cell's choice, and the first time it fills that control the control
     ' is not yet in the grid, so DisplayMember is not applied. These handlers bind the editing
-    ' control again once it is in the grid, turn a name back into the ID that VariableUpdater reads
-    ' and show the name for an ID. Under .NET the cell already holds the ID and shows the name
-    ' itself, and the editing control sits in a panel, so they do nothing there.
+    ' control again once it is in the grid, show the edited cell's own choice, store a pick in the
+    ' cell as its ID, turn a name the grid commits back into the ID that VariableUpdater reads, and
+    ' show the name for an ID. Under .NET the cell already works this way, so they change nothing.
+
+    ''' <summary>
+    ''' The combo box cell whose editing control is open.
+    ''' </summary>
+    Private editingCell As DataGridViewCell
+
+    Private Sub DataGridView2_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView2.CellBeginEdit
+        editingCell = DataGridView2.Rows(e.RowIndex).Cells(e.ColumnIndex)
+    End Sub
 
     Private Sub DataGridView2_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles DataGridView2.ControlAdded
         Dim combo As ComboBox = TryCast(e.Control, ComboBox)
         If combo Is Nothing OrElse variables Is Nothing Then Exit Sub
-        Dim currentValue As Object = Nothing
-        If DataGridView2.CurrentCell IsNot Nothing Then currentValue = DataGridView2.CurrentCell.Value
         combo.DataSource = Nothing
         combo.DataSource = variables
         combo.ValueMember = "nID"
         combo.DisplayMember = "sName"
-        If TypeOf currentValue Is Integer Then
-            combo.SelectedValue = currentValue
+        PrepareVariableCombo(combo)
+    End Sub
+
+    Private Sub DataGridView2_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView2.EditingControlShowing
+        Dim combo As ComboBox = TryCast(e.Control, ComboBox)
+        If combo IsNot Nothing Then PrepareVariableCombo(combo)
+    End Sub
+
+    ''' <summary>
+    ''' Selects the edited cell's variable and watches for a pick. The grid reuses one editing
+    ''' control, so it is watched once.
+    ''' </summary>
+    Private Sub PrepareVariableCombo(ByVal combo As ComboBox)
+        If editingCell IsNot Nothing AndAlso TypeOf editingCell.Value Is Integer Then
+            combo.SelectedValue = editingCell.Value
         Else
             combo.SelectedIndex = -1
         End If
+        RemoveHandler combo.SelectionChangeCommitted, AddressOf VariableCombo_SelectionChangeCommitted
+        AddHandler combo.SelectionChangeCommitted, AddressOf VariableCombo_SelectionChangeCommitted
+    End Sub
+
+    Private Sub VariableCombo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+        If editingCell Is Nothing Then Exit Sub
+        editingCell.Value = CType(sender, ComboBox).SelectedValue
+        DataGridView2.EndEdit()
     End Sub
 
     Private Sub DataGridView2_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellValueChanged
@@ -138,7 +167,7 @@ Public Class SellerDeckGoogleBaseTool
         End Try
     End Sub
 
-    Public Overrides Sub HelpToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overrides Sub FAQToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Using helpForm As New GoogleBaseHelp
             helpForm.ShowDialog(Me)
         End Using

@@ -52,9 +52,9 @@ Partial Class SellerDeckSpreadSheetImporter
         '
         Me.lblResults.AutoSize = False
         Me.lblResults.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.lblResults.Location = New System.Drawing.Point(0, 448)
+        Me.lblResults.Location = New System.Drawing.Point(0, 442)
         Me.lblResults.Padding = New System.Windows.Forms.Padding(8, 4, 0, 0)
-        Me.lblResults.Size = New System.Drawing.Size(760, 70)
+        Me.lblResults.Size = New System.Drawing.Size(760, 96)
         '
         'pnlOptions
         '
@@ -141,7 +141,7 @@ Partial Class SellerDeckSpreadSheetImporter
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 146)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(760, 302)
+        Me.DataGridView1.Size = New System.Drawing.Size(760, 296)
         Me.DataGridView1.TabIndex = 21
         '
         'colProductReference
@@ -185,7 +185,7 @@ Partial Class SellerDeckSpreadSheetImporter
         '
         'SellerDeckSpreadSheetImporter
         '
-        Me.ClientSize = New System.Drawing.Size(760, 540)
+        Me.ClientSize = New System.Drawing.Size(760, 560)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.pnlOptions)
         Me.Name = "SellerDeckSpreadSheetImporter"

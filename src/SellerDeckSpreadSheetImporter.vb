@@ -26,8 +26,17 @@ Public Class SellerDeckSpreadSheetImporter
         btnTestRun.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' A cell still being edited has not given the grid its value yet.
+    ''' </summary>
+    Protected Overrides Sub btnProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        DataGridView1.EndEdit()
+        MyBase.btnProcess_Click(sender, e)
+    End Sub
+
     Private Sub btnTestRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestRun.Click
         If BackgroundWorker1.IsBusy Then Exit Sub
+        DataGridView1.EndEdit()
         SetLabelsBeforeProcess()
         BackgroundWorker1.RunWorkerAsync("test")
     End Sub

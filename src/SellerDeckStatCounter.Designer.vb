@@ -58,10 +58,6 @@ Partial Class SellerDeckStatCounter
         Me.gbStatistics.SuspendLayout()
         Me.SuspendLayout()
         '
-        'btnProcess
-        '
-        Me.btnProcess.Text = "Count"
-        '
         'lblResults
         '
         Me.lblResults.Location = New System.Drawing.Point(12, 418)
@@ -114,7 +110,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblProductCount.Location = New System.Drawing.Point(200, 22)
         Me.lblProductCount.Name = "lblProductCount"
-        Me.lblProductCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblProductCount.Size = New System.Drawing.Size(80, 17)
         Me.lblProductCount.TabIndex = 1
         Me.lblProductCount.Text = "-"
         Me.lblProductCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -132,7 +128,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblDuplicateCount.Location = New System.Drawing.Point(200, 44)
         Me.lblDuplicateCount.Name = "lblDuplicateCount"
-        Me.lblDuplicateCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblDuplicateCount.Size = New System.Drawing.Size(80, 17)
         Me.lblDuplicateCount.TabIndex = 3
         Me.lblDuplicateCount.Text = "-"
         Me.lblDuplicateCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -150,7 +146,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblHiddenProductCount.Location = New System.Drawing.Point(200, 66)
         Me.lblHiddenProductCount.Name = "lblHiddenProductCount"
-        Me.lblHiddenProductCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblHiddenProductCount.Size = New System.Drawing.Size(80, 17)
         Me.lblHiddenProductCount.TabIndex = 5
         Me.lblHiddenProductCount.Text = "-"
         Me.lblHiddenProductCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -168,7 +164,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblDeletedProductCount.Location = New System.Drawing.Point(200, 88)
         Me.lblDeletedProductCount.Name = "lblDeletedProductCount"
-        Me.lblDeletedProductCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblDeletedProductCount.Size = New System.Drawing.Size(80, 17)
         Me.lblDeletedProductCount.TabIndex = 7
         Me.lblDeletedProductCount.Text = "-"
         Me.lblDeletedProductCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -186,7 +182,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblProductFragmentCount.Location = New System.Drawing.Point(200, 110)
         Me.lblProductFragmentCount.Name = "lblProductFragmentCount"
-        Me.lblProductFragmentCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblProductFragmentCount.Size = New System.Drawing.Size(80, 17)
         Me.lblProductFragmentCount.TabIndex = 9
         Me.lblProductFragmentCount.Text = "-"
         Me.lblProductFragmentCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -204,7 +200,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblSectionCount.Location = New System.Drawing.Point(200, 132)
         Me.lblSectionCount.Name = "lblSectionCount"
-        Me.lblSectionCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblSectionCount.Size = New System.Drawing.Size(80, 17)
         Me.lblSectionCount.TabIndex = 11
         Me.lblSectionCount.Text = "-"
         Me.lblSectionCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -222,7 +218,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblHiddenSectionCount.Location = New System.Drawing.Point(200, 154)
         Me.lblHiddenSectionCount.Name = "lblHiddenSectionCount"
-        Me.lblHiddenSectionCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblHiddenSectionCount.Size = New System.Drawing.Size(80, 17)
         Me.lblHiddenSectionCount.TabIndex = 13
         Me.lblHiddenSectionCount.Text = "-"
         Me.lblHiddenSectionCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -240,7 +236,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblDeletedSectionCount.Location = New System.Drawing.Point(200, 176)
         Me.lblDeletedSectionCount.Name = "lblDeletedSectionCount"
-        Me.lblDeletedSectionCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblDeletedSectionCount.Size = New System.Drawing.Size(80, 17)
         Me.lblDeletedSectionCount.TabIndex = 15
         Me.lblDeletedSectionCount.Text = "-"
         Me.lblDeletedSectionCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -258,7 +254,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblProductPriceEntries.Location = New System.Drawing.Point(200, 198)
         Me.lblProductPriceEntries.Name = "lblProductPriceEntries"
-        Me.lblProductPriceEntries.Size = New System.Drawing.Size(80, 13)
+        Me.lblProductPriceEntries.Size = New System.Drawing.Size(80, 17)
         Me.lblProductPriceEntries.TabIndex = 17
         Me.lblProductPriceEntries.Text = "-"
         Me.lblProductPriceEntries.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -276,7 +272,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblComponentCount.Location = New System.Drawing.Point(200, 220)
         Me.lblComponentCount.Name = "lblComponentCount"
-        Me.lblComponentCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblComponentCount.Size = New System.Drawing.Size(80, 17)
         Me.lblComponentCount.TabIndex = 19
         Me.lblComponentCount.Text = "-"
         Me.lblComponentCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -294,7 +290,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblAttributeCount.Location = New System.Drawing.Point(200, 242)
         Me.lblAttributeCount.Name = "lblAttributeCount"
-        Me.lblAttributeCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblAttributeCount.Size = New System.Drawing.Size(80, 17)
         Me.lblAttributeCount.TabIndex = 21
         Me.lblAttributeCount.Text = "-"
         Me.lblAttributeCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -312,7 +308,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblChoiceCount.Location = New System.Drawing.Point(200, 264)
         Me.lblChoiceCount.Name = "lblChoiceCount"
-        Me.lblChoiceCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblChoiceCount.Size = New System.Drawing.Size(80, 17)
         Me.lblChoiceCount.TabIndex = 23
         Me.lblChoiceCount.Text = "-"
         Me.lblChoiceCount.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -330,7 +326,7 @@ Partial Class SellerDeckStatCounter
         '
         Me.lblPermutationCount.Location = New System.Drawing.Point(200, 286)
         Me.lblPermutationCount.Name = "lblPermutationCount"
-        Me.lblPermutationCount.Size = New System.Drawing.Size(80, 13)
+        Me.lblPermutationCount.Size = New System.Drawing.Size(80, 17)
         Me.lblPermutationCount.TabIndex = 25
         Me.lblPermutationCount.Text = "-"
         Me.lblPermutationCount.TextAlign = System.Drawing.ContentAlignment.TopRight

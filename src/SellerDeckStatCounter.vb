@@ -45,7 +45,7 @@ Public Class SellerDeckStatCounter
         lblPermutationCount.Text = report.PermutationCount.ToString("N0")
     End Sub
 
-    Public Overrides Sub HelpToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overrides Sub FAQToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Using helpForm As New ReportingHelp
             helpForm.ShowDialog(Me)
         End Using
