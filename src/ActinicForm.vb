@@ -51,12 +51,11 @@ Public Class ActinicForm
 
 #Region " Misc Functions "
     Private Sub ActinicForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only a saved path other than "C:\" is tried at startup; with "C:\" the Process button
-        ' keeps its designer state and no manager is created.
+        ' Only a saved path other than "C:\" is tried at startup; Process stays disabled until it
+        ' connects.
+        ResetUtilitySettings()
         If My.Settings.DatabaseFile <> "C:\" Then
-            ' A failed connection check clears this again through ResetUtilitySettings.
-            btnProcess.Enabled = True
-            myDatabaseManager = New DatabaseManager(My.Settings.DatabaseFile)
+            myDatabaseManager = New DatabaseManager(My.Settings.DatabaseFile & "\ActinicCatalog.mdb")
             If myDatabaseManager.CheckDatabaseConnection() = True Then
                 btnProcess.Enabled = True
                 'prefill text field with link from app.config file
@@ -64,7 +63,6 @@ Public Class ActinicForm
                 lblDatabasePath.Text = My.Settings.DatabaseFile.ToString()
             Else
                 Me.lblResults.Text = "There is a problem connecting to the  database - please try again"
-                ResetUtilitySettings()
             End If
         End If
     End Sub
@@ -150,8 +148,7 @@ Public Class ActinicForm
             'Cancel Thread
             BackgroundWorker1.CancelAsync()
         End If
-        ' The screen resets at once, without waiting for the worker to finish.
-        SetLabelsAfterProcess()
+        ' The screen resets when the worker completes, so Process can't start it again while busy.
 
     End Sub
 

@@ -7,19 +7,21 @@ Imports peldeTro.garvidex.Actinic.BLL
 ''' </summary>
 Public Class ActinicImporterModalPopupProgressForm
 
+    ''' <summary>
+    ''' The form that started the import; RunGalleviaImport reads the file and database from it.
+    ''' </summary>
+    Public Importer As ActinicImporterForm
+
     Public Sub StartImportProgress(ByVal importer As ActinicImporterForm)
         If BackgroundWorker1.IsBusy Then Exit Sub
+        Me.Importer = importer
         lblStatus.Text = "Importing " & importer.tbCSVfile.Text & " ..."
         ProgressBar1.Value = 0
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' RunGalleviaImport reads the file and database from the ActinicImporterForm default
-        ' instance. VB keeps default instances per thread and only the UI thread's is the form on
-        ' screen, so the import itself is handed back to the UI thread; the worker lets this window
-        ' show first and reports when the import has ended.
-        e.Result = Me.Invoke(New Func(Of String)(Function() ImportManager.RunGalleviaImport(Me)))
+        e.Result = ImportManager.RunGalleviaImport(Me)
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

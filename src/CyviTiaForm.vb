@@ -67,7 +67,7 @@ Public Class CyviTiaForm
 
     Protected Overrides Sub btnProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim worker As BackgroundWorker = WorkerForSelectedTab()
-        ' Cancel resets the buttons before a worker has stopped.
+        ' A worker still busy can't be started again: RunWorkerAsync would throw.
         If worker.IsBusy Then
             lblResults.Text = "The last report is still stopping - please try again in a moment"
             Exit Sub

@@ -1,6 +1,6 @@
 Public Class SSPMetaDataCopier
 
-    Overrides Sub BgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+    Overrides Sub BgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
         Try
             Me.SetLabelText_ThreadSafe(Me.lblResults, garvidex.Actinic.BLL.CustomisedManager.SPPMetaDataCopy(Me))

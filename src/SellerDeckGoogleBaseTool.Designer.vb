@@ -76,7 +76,7 @@ Partial Class SellerDeckGoogleBaseTool
         Me.lblInstructions.Name = "lblInstructions"
         Me.lblInstructions.Size = New System.Drawing.Size(585, 36)
         Me.lblInstructions.TabIndex = 0
-        Me.lblInstructions.Text = "Type or paste (Ctrl+V) product codes into the first column and their values into the others." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In the top row choose the variable each column sets; Process saves the values."
+        Me.lblInstructions.Text = "Type product codes into the first column and their values into the others." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In the top row choose the variable each column sets; Process saves the values."
         '
         'btnRemoveDuplicates
         '

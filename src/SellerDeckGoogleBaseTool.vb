@@ -180,48 +180,4 @@ Public Class SellerDeckGoogleBaseTool
         DataGridView2.Columns(e.Column.Index).Width = e.Column.Width
     End Sub
 
-    ''' <summary>
-    ''' Ctrl+V in DataGridView1 with spreadsheet cells on the clipboard pastes them as rows. A
-    ''' single value pastes into the cell being edited as usual. The form sees the key before the
-    ''' grid, which under Mono raises no KeyDown for it.
-    ''' </summary>
-    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        If keyData = (Keys.Control Or Keys.V) AndAlso DataGridView1.ContainsFocus Then
-            Dim text As String = Clipboard.GetText()
-            If text.Contains(vbTab) OrElse text.TrimEnd(CChar(vbCr), CChar(vbLf)).Contains(vbLf) Then
-                DataGridView1.CancelEdit()
-                DataGridView1.EndEdit()
-                PasteRows(text)
-                Return True
-            End If
-        End If
-        Return MyBase.ProcessCmdKey(msg, keyData)
-    End Function
-
-    ''' <summary>
-    ''' Pastes spreadsheet text (tab between cells, a line per row) from the current cell on,
-    ''' adding rows as needed.
-    ''' </summary>
-    Private Sub PasteRows(ByVal text As String)
-        Dim rowIndex As Integer = 0
-        Dim firstColumn As Integer = 0
-        If DataGridView1.CurrentCell IsNot Nothing Then
-            rowIndex = DataGridView1.CurrentCell.RowIndex
-            firstColumn = DataGridView1.CurrentCell.ColumnIndex
-        End If
-        For Each line As String In text.Replace(vbCr, "").Split(CChar(vbLf))
-            If line = "" Then Continue For
-            If rowIndex >= DataGridView1.Rows.Count OrElse DataGridView1.Rows(rowIndex).IsNewRow Then
-                rowIndex = DataGridView1.Rows.Add()
-            End If
-            Dim values() As String = line.Split(CChar(vbTab))
-            For i As Integer = 0 To values.Length - 1
-                If firstColumn + i < DataGridView1.ColumnCount Then
-                    DataGridView1.Rows(rowIndex).Cells(firstColumn + i).Value = values(i)
-                End If
-            Next
-            rowIndex += 1
-        Next
-    End Sub
-
 End Class

@@ -78,7 +78,7 @@ Partial Class SellerDeckSpreadSheetImporter
         Me.lblInstructions.Name = "lblInstructions"
         Me.lblInstructions.Size = New System.Drawing.Size(520, 13)
         Me.lblInstructions.TabIndex = 6
-        Me.lblInstructions.Text = "Type the rows below or paste them from a spreadsheet (Ctrl+V). Prices have decimals, e.g. 12.50."
+        Me.lblInstructions.Text = "Type the rows below. Prices have decimals, e.g. 12.50."
         '
         'lblPrice2
         '

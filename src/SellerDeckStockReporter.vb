@@ -98,7 +98,8 @@ Public Class SellerDeckStockReporter
 
     Private Sub LoadDataBase()
 
-        If My.Settings.DatabaseFile <> "" Then
+        ' "C:\" is the setting's default, before any site is chosen.
+        If My.Settings.DatabaseFile <> "C:\" Then
             ' The setting holds a folder, and the catalogue file name is appended to it.
             myDatabaseManager = New garvidex.Actinic.DAL.DatabaseManager(My.Settings.DatabaseFile.ToString() & "\ActinicCatalog.mdb")
             lblDatabasePath.Text = My.Settings.DatabaseFile.ToString

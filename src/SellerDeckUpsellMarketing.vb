@@ -247,9 +247,9 @@ Public Class SellerDeckUpsellMarketing
 
     Private Sub BuildSectionNameRecursive(ByVal n As TreeNode, ByRef SelectedSectionList As List(Of String))
         If n.Checked = True Then
-            ' Only nodes whose Tag is of a type named Product are collected. Checked section nodes
-            ' are skipped, though their children are still visited below.
-            If n.Tag.GetType.Name = "Product" Then
+            ' Only nodes whose Tag is a Product are collected. Checked section nodes and the root
+            ' (which has no Tag) are skipped, though their children are still visited below.
+            If TypeOf n.Tag Is Product Then
                 SelectedSectionList.Add(n.Name)
             End If
         End If
@@ -286,9 +286,9 @@ Public Class SellerDeckUpsellMarketing
 
     Public Sub LoadDatabase()
 
-        ' With no folder set, no manager is created, so CheckandLoadData hides the working
-        ' controls.
-        If My.Settings.DatabaseFile <> "" Then
+        ' With no folder set (the setting's default "C:\"), no manager is created, so
+        ' CheckandLoadData hides the working controls.
+        If My.Settings.DatabaseFile <> "C:\" Then
             ' The setting holds a folder, and the catalogue file name is appended to it.
             myDatabaseManager = New garvidex.Actinic.DAL.DatabaseManager(My.Settings.DatabaseFile.ToString + "\ActinicCatalog.mdb")
             lblDatabasePath.Text = My.Settings.DatabaseFile.ToString

@@ -36,8 +36,8 @@ Public Class SellerDeckWorldShipAddon
     Private Sub SellerDeckWorldShipAddon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Load the setting for database selection
         If My.Settings.DatabaseFile <> "C:\" And My.Settings.DatabaseFile <> "" Then
-            ' create the object based on saved default db-file
-            myDatabaseManager = New DatabaseManager(CStr(My.Settings.DatabaseFile))
+            ' create the object based on the saved site folder, like Choose Database does
+            myDatabaseManager = New DatabaseManager(CStr(My.Settings.DatabaseFile) & "\ActinicCatalog.mdb")
         End If
         CheckDatabase()
 

@@ -15,7 +15,7 @@ Public Class SingleProductPageSetter
     ''' Runs on the worker thread, so the results label is only updated through
     ''' SetLabelText_ThreadSafe.
     ''' </summary>
-    Public Overrides Sub BgWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+    Public Overrides Sub BgWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
             Me.SetLabelText_ThreadSafe(lblResults, garvidex.Actinic.BLL.CustomisedManager.RunProductPageSetter(Me))
         Catch ex As Exception

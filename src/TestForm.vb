@@ -31,6 +31,8 @@ Public Class TestForm
         ' With no ValueMember set, SelectedValue is the bound item itself. It is Nothing when the
         ' list is empty.
         mylist = myreg.GetSitesByVersion(CType(sender, ComboBox).SelectedValue)
+        ' Shows each site by its name, not by its type name.
+        Me.cbSites.DisplayMember = "SiteName"
         Me.cbSites.DataSource = mylist
     End Sub
 End Class

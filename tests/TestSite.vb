@@ -1,6 +1,9 @@
 Imports System.IO
 Imports System.Data.Odbc
 
+' Tests share My.Settings and the Mono registry that makesite.sh writes, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' A site made by stubs/makesite.sh in a temp folder and chosen as File &gt; Choose Site would
 ''' choose it (My.Settings.DatabaseFile and ActinicVersion), with SQL to put data in it.

@@ -224,6 +224,7 @@ Public Class CustomisedManager
       ' with no space after the dot.
       myParentSection.MetaDescription = aProduct.ShortDescription & "." & mySection.MetaDescription
       myParentSection.MetaKeywords = mySection.MetaKeywords
+      myParentSection.HasChanged = True
 
       If SectionManager.Save(constr, myParentSection) <> -1 Then
        i = i + 1
@@ -399,11 +400,9 @@ Public Class CustomisedManager
 
 
  Public Shared Sub UpdateProgressBar(ByVal myForm As ActinicForm, ByVal percentage As Integer)
-  ' On cancel, End stops the whole application at once, not just this report. No later statement,
-  ' Finally block or form closing code runs, and the worker never reports completion.
+  ' On cancel no more progress is reported; the report runs on to its end and the worker completes.
   If myForm.BackgroundWorker1.CancellationPending = True Then
    myForm.BackgroundWorker1.CancelAsync()
-   End
   Else
    myForm.BackgroundWorker1.ReportProgress(percentage)
   End If
@@ -559,10 +558,10 @@ Public Class CustomisedManager
   Dim constr As String = myForm.myDatabaseManager.ConnString
   Dim myProdRefSummary As String = myForm.lblProdRefSummary.Text
 
-  ' get the completed orders list
+  ' get the orders of every payment status: PopulateCyviTiaOrderFields tells the failed ones apart
   ' Lets try a dropdown to select the payment status for the report
 
-  Dim myOrderList As OrderList = OrderManager.GetCompletedOrderListBetweenDatesByProdRef(constr, CDate(myForm.DateTimePicker1.Value.ToShortDateString), CDate(myForm.DateTimePicker2.Value.ToShortDateString), myProdRefSummary.Split(","c), "F")
+  Dim myOrderList As OrderList = OrderManager.GetCompletedOrderListBetweenDatesByProdRef(constr, CDate(myForm.DateTimePicker1.Value.ToShortDateString), CDate(myForm.DateTimePicker2.Value.ToShortDateString), myProdRefSummary.Split(","c), "F", False)
 
   Dim myCustomerOrders As New CustomerOrderList
   Dim myIncompleteOrderList As New CustomerOrderList
@@ -1113,7 +1112,9 @@ Public Class CustomisedManager
      myForm.BackgroundWorker1.CancelAsync()
      Exit For
     Else
-     myForm.BackgroundWorker1.ReportProgress(nCount / nTotalCount * 100)
+     ' nCount counts the steps of both loops, at most rowCount2 * (nTotalCount + 1), so the
+     ' percentage stays within 100.
+     myForm.BackgroundWorker1.ReportProgress(nCount / (rowCount2 * (nTotalCount + 1)) * 100)
      nCount += 1
     End If
    Next
@@ -1139,7 +1140,7 @@ Public Class CustomisedManager
     myForm.BackgroundWorker1.CancelAsync()
     Exit For
    Else
-    myForm.BackgroundWorker1.ReportProgress(nCount / rowCount2 * 100)
+    myForm.BackgroundWorker1.ReportProgress(nCount / (rowCount2 * (nTotalCount + 1)) * 100)
     nCount += 1
    End If
 
@@ -1165,7 +1166,7 @@ Public Class CustomisedManager
    ResultString = ResultString & vbCrLf & "There have been " & CStr(newProductList.Count) & " new products"
 
    ProductPropertyManager.Insert(myForm.myDatabaseManager.ConnString, newProductPropertyList)
-   ResultString = ResultString & vbCrLf & "There have been " & CStr(responseCount) & " new prices"
+   ResultString = ResultString & vbCrLf & "There have been " & CStr(newProductPropertyList.Count) & " new prices"
 
   End If
 
@@ -1473,8 +1474,9 @@ Public Class CustomisedManager
       flagUPD = True
       CNTvar = CNTvar + 1
 
+     Else
+      eANAlterCount = eANAlterCount + 1
      End If
-     eANAlterCount = eANAlterCount + 1
     End If
 
 
@@ -1491,8 +1493,7 @@ Public Class CustomisedManager
   If mUDPList.Count > 0 Then
 
    ' All collected values are written in one save after the row loop.
-   UserDefinedPropertyManager.Save(myForm.myDatabaseManager.ConnString, mUDPList)
-   nCount2 += 1
+   nCount2 = UserDefinedPropertyManager.Save(myForm.myDatabaseManager.ConnString, mUDPList)
 
    ResultString = ResultString & vbCrLf & "There have been " & CStr(nCount2) & " EAN codes updated"
 
@@ -1657,7 +1658,8 @@ Public Class CustomisedManager
    Dim sortedProductPropertyList As ProductPropertyList
    Dim sortedPermutationList As ProductPropertyList
    Dim comparerObject As New ProductPropertyList.PropertyComparer_BySequence
-   sortedProductPropertyList = Choicelist.GetByProdReference(tmpProduct.ProductReference)
+   ' GetByProdReference gives Nothing for a product without choices: its permutations stay as they are.
+   sortedProductPropertyList = If(Choicelist.GetByProdReference(tmpProduct.ProductReference), New ProductPropertyList)
 
    sortedProductPropertyList.Sort(comparerObject)
    sortedPermutationList = permutationList.GetByProdReference(tmpProduct.ProductReference)

@@ -6,8 +6,7 @@ Imports System.Data.OleDb
 
 Namespace garvidex.Actinic.BLL
     ''' <summary>
-    ''' prodList and secList are shared and are not cleared in this class, so products from earlier
-    ''' runs in the same process stay in the list.
+    ''' prodList and secList are shared; each import run starts prodList empty.
     ''' </summary>
     Public Class ImportManager
 
@@ -16,18 +15,18 @@ Namespace garvidex.Actinic.BLL
 
         ''' <summary>
         ''' The order is: check the file, read its rows, check the database, build the products,
-        ''' then save them. Building the products already writes sections, and End stops the whole
-        ''' application, not just the import.
+        ''' then save them. Building the products already writes sections. A bad file or database
+        ''' stops the import (not the application) with an exception carrying the message.
         ''' </summary>
         Public Shared Function RunGalleviaImport(ByVal mainForm As ActinicImporterModalPopupProgressForm) As String
             'validate csvfile
 
-            Dim csvFile As String = ActinicImporterForm.tbCSVfile.Text
-            Dim myDatabaseManager As DatabaseManager = ActinicImporterForm.myDatabaseManager
+            Dim csvFile As String = mainForm.Importer.tbCSVfile.Text
+            Dim myDatabaseManager As DatabaseManager = mainForm.Importer.myDatabaseManager
+            prodList.Clear()
 
             If Not checkFileContents(csvFile) Then
-                MsgBox("Error with the CSV file.Please check the format")
-                End
+                Throw New Exception("Error with the CSV file.Please check the format")
             End If
 
             Dim myArrayList As New ArrayList
@@ -41,19 +40,18 @@ Namespace garvidex.Actinic.BLL
 
             'validate mydatabase
             If Not myDatabaseManager.CheckDatabaseConnection() Then
-                MsgBox("Error with the database connection. Please check again")
-                End
+                Throw New Exception("Error with the database connection. Please check again")
             End If
 
             'import the data here
-            ConvertArrayToProductList(myDatabaseManager.ConnString, myArrayList)
+            ConvertArrayToProductList(myDatabaseManager.ConnString, myArrayList, mainForm)
 
             For Each p As Product In prodList
-                ' Save returns the new product's id. Each property's sContentID is set to that id
-                ' before saving, so properties must be saved after their product.
-                Dim prodId As String = ProductManager.Save(myDatabaseManager.ConnString, p)
+                ' Save writes the product and its properties. Each property's sContentID is then set
+                ' to the product's reference (its id) and the property saved again.
+                ProductManager.Save(myDatabaseManager.ConnString, p)
                 For Each u As UserDefinedProperty In p.UDPList
-                    u.sContentID = prodId
+                    u.sContentID = p.ProductReference
                     UserDefinedPropertyManager.Save(myDatabaseManager.ConnString, u)
                 Next
 
@@ -108,9 +106,9 @@ Namespace garvidex.Actinic.BLL
 
         ''' <summary>
         ''' Each row needs at least 38 fields (indexes 0 to 37). Rows with an empty column 1 are
-        ''' skipped but still count toward progress.
+        ''' skipped but still count toward progress, which goes to mainForm's worker (the popup).
         ''' </summary>
-        Public Shared Sub ConvertArrayToProductList(ByVal myConnectionstring As String, ByVal anArrayList As ArrayList)
+        Public Shared Sub ConvertArrayToProductList(ByVal myConnectionstring As String, ByVal anArrayList As ArrayList, ByVal mainForm As ActinicImporterModalPopupProgressForm)
 
             Dim fCount As Integer = 0
 

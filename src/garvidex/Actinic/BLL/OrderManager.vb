@@ -46,10 +46,10 @@ Namespace garvidex.Actinic.BLL
 
         ''' <summary>
         ''' When no status is given, orderStatus defaults to "F". ProdRefStrings is passed unchanged
-        ''' to the data layer.
+        ''' to the data layer. completedOnly False takes orders of any payment status.
         ''' </summary>
-        Shared Function GetCompletedOrderListBetweenDatesByProdRef(ByVal myConnectionString As String, startDate As DateTime, EndDate As DateTime, ProdRefStrings() As String, Optional ByVal orderStatus As String = "F") As BOL.OrderList
-            Return DAL.OrderDB.GetCompletedOrderListBetweenDatesByProdRef(myConnectionString, startDate, EndDate, ProdRefStrings, orderStatus)
+        Shared Function GetCompletedOrderListBetweenDatesByProdRef(ByVal myConnectionString As String, startDate As DateTime, EndDate As DateTime, ProdRefStrings() As String, Optional ByVal orderStatus As String = "F", Optional ByVal completedOnly As Boolean = True) As BOL.OrderList
+            Return DAL.OrderDB.GetCompletedOrderListBetweenDatesByProdRef(myConnectionString, startDate, EndDate, ProdRefStrings, orderStatus, completedOnly)
         End Function
 
         Shared Function GetContactIDsForCompletedOrdersBetweenDates(ByVal myConnectionString As String, startDate As DateTime, EndDate As DateTime) As List(Of Integer)

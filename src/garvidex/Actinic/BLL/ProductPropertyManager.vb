@@ -4,7 +4,7 @@ Imports peldeTro.garvidex.Actinic.BOL
 Namespace garvidex.Actinic.BLL
 ''' <summary>
 ''' Business rules for product property rows. Save decides between insert and update using the -1
-''' key sentinel.
+''' (or 0) key sentinel.
 ''' </summary>
 Public Class ProductPropertyManager
 
@@ -91,9 +91,9 @@ Public Class ProductPropertyManager
 
         Try
 
-            ' An nPropertyID of -1 marks a property with no key yet. Any other value is treated as
-            ' an existing row and updated without a lookup.
-            If aProductProperty.nPropertyID <> -1 Then
+            ' An nPropertyID of -1, or the 0 a new ProductProperty starts with, marks a property with
+            ' no key yet. Any other value is treated as an existing row and updated without a lookup.
+            If aProductProperty.nPropertyID > 0 Then
                 Update(myConnectionString, aProductProperty)
 
             Else

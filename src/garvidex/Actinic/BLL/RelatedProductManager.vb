@@ -45,16 +45,16 @@ Namespace garvidex.Actinic.BLL
         ''' </summary>
         Shared Function AppendNewProducts(ByVal myConnectionString As String, ByVal fromList As List(Of String), ByVal toList As List(Of String)) As Integer
             Dim AddCount As Integer = 0
-            For Each prodRefFrom As String In fromList
+            For Each prodRef As String In toList
                 Dim relatedproductList As BOL.RelatedProductList
-                relatedproductList = GetListByProductRef(prodRefFrom, myConnectionString)
+                relatedproductList = GetListByProductRef(prodRef, myConnectionString)
                 Dim order As Integer = 0
-                ' Order starts one past the nOrder of the last entry returned for the fromList
-                ' reference, or at 0 if there is none. A last nOrder of 4 gives 5, 6, and so on.
+                ' Order starts one past the nOrder of the last link the toList reference already
+                ' has, or at 0 if there is none. A last nOrder of 4 gives 5, 6, and so on.
                 If relatedproductList.Count > 0 Then
                     order = relatedproductList.Item(relatedproductList.Count - 1).nOrder + 1
                 End If
-                For Each prodRef As String In toList
+                For Each prodRefFrom As String In fromList
                     If Not prodRefFrom.Equals(prodRef) Then
                         Try
                             If Insert(myConnectionString, New BOL.RelatedProduct(prodRef, prodRefFrom, order)) Then

@@ -58,15 +58,19 @@ Public Class SectionManager
 
 
     ''' <summary>
-    ''' Returns -1 for an unchanged section, otherwise the result of Update or Insert.
+    ''' Returns -1 for an unchanged section, the stored id for a new section whose name is stored,
+    ''' otherwise the result of Update or Insert.
     ''' </summary>
     Public Shared Function Save(ByVal myConnectionString As String, ByVal aSection As Section) As Integer
         'first check if there has been changes
         If aSection.HasChanged Then
             ' Sections are matched by SectionText, so two sections with the same text resolve to
             ' one row. A SectionID of 0 means no row has that name. The name is looked up again on
-            ' the next line.
+            ' the next lines.
             If GetItemByName(myConnectionString, aSection.SectionText).SectionID <> 0 Then
+                ' A new Section (SectionID 0) naming a stored one gets that section's id and leaves
+                ' it as stored; only a section read from the catalogue is written over it.
+                If aSection.SectionID = 0 Then Return GetItemByName(myConnectionString, aSection.SectionText).SectionID
                 'update
                 aSection.SectionID = GetItemByName(myConnectionString, aSection.SectionText).SectionID
 

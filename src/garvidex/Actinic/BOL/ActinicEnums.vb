@@ -18,15 +18,16 @@ Public Enum ProductListType
 End Enum
 
 ''' <summary>
-''' Values start at 3, so casting an integer 0 to 2 gives no named member.
+''' Values are the catalogue's nType codes (4 to 8, as ProductProperty.Type and the DAL read
+''' them), so casting an integer 0 to 3 gives no named member.
 ''' </summary>
 Public Enum ProductPropertyType
-  ProductPricing = 3
-  Component = 4
-  Attribute = 5
-  Choice = 6
-  Permutation = 7
-  AssociatedProduct = 8
+  ProductPricing = 4
+  Component = 5
+  Attribute = 6
+  Choice = 7
+  Permutation = 8
+  AssociatedProduct = 9
 End Enum
 
 Public Enum OrderStatus

@@ -9,8 +9,8 @@ Public Class UserDefinedProperty
 
     ''' <summary>
     ''' nID. 0 marks a property that is not in the database yet: UserDefinedPropertyManager.Save
-    ''' inserts when it is 0 (the insert takes the next free nID) and updates otherwise. Neither
-    ''' constructor sets it.
+    ''' inserts when it is 0 (the insert takes the next free nID and sets it here) and updates
+    ''' otherwise. Neither constructor sets it.
     ''' </summary>
     Private _nId As Integer
     Public Property nId() As Integer

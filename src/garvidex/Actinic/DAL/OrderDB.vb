@@ -249,9 +249,10 @@ Public Class OrderDB
 
     ''' <summary>
     ''' Returns orders with Status = orderStatus and nPaymentStatus = 10 in the date range that
-    ''' contain at least one of the given product references.
+    ''' contain at least one of the given product references; with completedOnly False, orders of
+    ''' any payment status.
     ''' </summary>
-    Public Shared Function GetCompletedOrderListBetweenDatesByProdRef(ByVal myConnectionString As String, ByVal startDate As Date, ByVal EndDate As Date, ByVal ProdRefStrings() As String, Optional ByVal orderStatus As String = "F") As OrderList
+    Public Shared Function GetCompletedOrderListBetweenDatesByProdRef(ByVal myConnectionString As String, ByVal startDate As Date, ByVal EndDate As Date, ByVal ProdRefStrings() As String, Optional ByVal orderStatus As String = "F", Optional ByVal completedOnly As Boolean = True) As OrderList
 
         Dim aOrders As New OrderList
 
@@ -276,7 +277,7 @@ Public Class OrderDB
 
             ' DISTINCT keeps an order to one row even when several of its detail lines match the
             ' product list.
-            Dim aCommand As New OdbcCommand("SELECT DISTINCT [Order Sequence Number] FROM [Order] INNER JOIN OrderDetail ON OrderDetail.OrderSequenceNumber = [Order].[Order Sequence Number] WHERE OrderDetail.ProductReference IN (" & prodRefIN & ") AND [Order].Status = ? AND [Order].nPaymentStatus = 10 AND [Order].[Date Ordered] BETWEEN ? AND ? ORDER BY [Order].[Order Sequence Number] ASC")
+            Dim aCommand As New OdbcCommand("SELECT DISTINCT [Order Sequence Number] FROM [Order] INNER JOIN OrderDetail ON OrderDetail.OrderSequenceNumber = [Order].[Order Sequence Number] WHERE OrderDetail.ProductReference IN (" & prodRefIN & ") AND [Order].Status = ?" & If(completedOnly, " AND [Order].nPaymentStatus = 10", "") & " AND [Order].[Date Ordered] BETWEEN ? AND ? ORDER BY [Order].[Order Sequence Number] ASC")
             aCommand.Connection = aConnection
             Dim prodRefIndex As Integer = 0
             ' ODBC binds "?" markers by position, not by name, so the product references must be

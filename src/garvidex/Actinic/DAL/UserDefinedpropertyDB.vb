@@ -460,9 +460,11 @@ Public Class UserDefinedpropertyDB
             ' execute query
             Dim i As Integer
             ' A failure during the insert is reported as False rather than thrown. Open and
-            ' GetNewnID above are outside the Try, so failures there still throw.
+            ' GetNewnID above are outside the Try, so failures there still throw. The stored
+            ' property takes its new nID, so saving it again updates this row.
             Try
                 i = myCommand.ExecuteNonQuery()
+                aUserDefinedProperty.nId = CInt(myCommand.Parameters("@nID").Value)
                 Insert = True
             Catch ex As Exception
                 Insert = False
