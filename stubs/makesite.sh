@@ -25,7 +25,8 @@ rm -f "$folder/ActinicCatalog.mdb"
 sqlite3 "$folder/ActinicCatalog.mdb" < "$here/catalog.sql"
 
 # Written through Mono so that its registry files (~/.mono/registry) are in its own format,
-# then read back by a second process (the csharp tool exits 0 even on errors).
+# flushed at once (Mono may write them on a timer), then read back by a second process (the
+# csharp tool exits 0 even on errors).
 export SITE_VERSION=$version SITE_KEY="Software\\Actinic\\$version" SITE_NUMBER=$number SITE_NAME=$site SITE_PATH=$folder
 csharp -e '
 using (var k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(System.Environment.GetEnvironmentVariable("SITE_KEY"))) {
@@ -35,7 +36,9 @@ using (var k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(System.Environm
     {
         s.SetValue("Path", System.Environment.GetEnvironmentVariable("SITE_PATH"));
         s.SetValue("Name", System.Environment.GetEnvironmentVariable("SITE_NAME"));
+        s.Flush();
     }
+    k.Flush();
 }'
 back=$(csharp -e '
 using (var k = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(System.Environment.GetEnvironmentVariable("SITE_KEY")))

@@ -14,10 +14,11 @@ Friend Class TestSite
 
     Sub New(Optional ByVal version As String = "2014")
         Dim script As String = Path.Combine(Environment.GetEnvironmentVariable("ODBCSYSINI"), "makesite.sh")
-        Dim start As New ProcessStartInfo("sh", String.Format("""{0}"" ""{1}"" Shop {2}", script, Folder, version)) With {.UseShellExecute = False}
+        Dim start As New ProcessStartInfo("sh", String.Format("""{0}"" ""{1}"" Shop {2}", script, Folder, version)) With {.UseShellExecute = False, .RedirectStandardError = True}
         Using p As Process = Process.Start(start)
+            Dim errors As String = p.StandardError.ReadToEnd()
             p.WaitForExit()
-            If p.ExitCode <> 0 Then Throw New InvalidOperationException("makesite.sh failed")
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("makesite.sh failed: " & errors)
         End Using
         peldeTro.My.MySettings.Default.DatabaseFile = Folder
         peldeTro.My.MySettings.Default.ActinicVersion = version
