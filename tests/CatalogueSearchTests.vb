@@ -7,29 +7,12 @@ Imports System.Windows.Forms
 Public Class CatalogueSearchTests
 
 #Region "Helpers"
-    ''' <summary>Inserts a row with every column 0 or '' except the given name/value pairs.</summary>
-    Private Shared Sub Seed(ByVal site As TestSite, ByVal table As String, ByVal ParamArray given() As Object)
-        Dim values As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        Using conn As New Data.Odbc.OdbcConnection(site.Manager.ConnString)
-            conn.Open()
-            Using r As Data.Odbc.OdbcDataReader = New Data.Odbc.OdbcCommand("SELECT * FROM " & table & " WHERE 0 = 1", conn).ExecuteReader()
-                For i As Integer = 0 To r.FieldCount - 1
-                    values("[" & r.GetName(i) & "]") = If(r.GetFieldType(i) Is GetType(String), "''", "0")
-                Next
-            End Using
-        End Using
-        For i As Integer = 0 To given.Length - 1 Step 2
-            values("[" & CStr(given(i)) & "]") = If(TypeOf given(i + 1) Is String, "'" & CStr(given(i + 1)) & "'", CStr(given(i + 1)))
-        Next
-        site.Exec(String.Format("INSERT INTO {0} ({1}) VALUES ({2})", table, String.Join(",", values.Keys), String.Join(",", values.Values)))
-    End Sub
-
     Private Shared Sub Product(ByVal site As TestSite, ByVal ref As String, ByVal section As Integer, ByVal description As String, ByVal ParamArray more() As Object)
-        Seed(site, "Product", {"Product Reference", ref, "nParentSectionID", section, "Short description", description, "Status", "N"}.Concat(more).ToArray())
+        site.Seed("Product", {"Product Reference", ref, "nParentSectionID", section, "Short description", description, "Status", "N"}.Concat(more).ToArray())
     End Sub
 
     Private Shared Sub Section(ByVal site As TestSite, ByVal id As Integer, ByVal text As String, ByVal ParamArray more() As Object)
-        Seed(site, "[Catalog Section]", {"nSectionID", id, "nParentSectionID", 0, "Section text", text, "Status", "N"}.Concat(more).ToArray())
+        site.Seed("[Catalog Section]", {"nSectionID", id, "nParentSectionID", 0, "Section text", text, "Status", "N"}.Concat(more).ToArray())
     End Sub
 
     ''' <summary>Two sections, Hats (1) and Shoes (2), with five products.</summary>
@@ -324,7 +307,7 @@ Public Class CatalogueSearchTests
         Dim id As Integer = 0
         For Each type As Integer In {4, 5, 5, 6, 6, 6, 7, 7, 7, 7, 8}
             id += 1
-            Seed(site, "ProductProperties", "nPropertyID", id, "sProductRef", "HAT-01", "nType", type, "sStatus", "N")
+            site.Seed("ProductProperties", "nPropertyID", id, "sProductRef", "HAT-01", "nType", type, "sStatus", "N")
         Next
         Using form As SellerDeckStatCounter = Open(Of SellerDeckStatCounter)()
             Assert.True(form.btnProcess.Enabled)

@@ -7,39 +7,22 @@ Imports System.Windows.Forms
 Public Class CatalogueUpdateTests
 
 #Region "Helpers"
-    ''' <summary>Inserts a row with every column 0 or '' except the given name/value pairs.</summary>
-    Private Shared Sub Seed(ByVal site As TestSite, ByVal table As String, ByVal ParamArray given() As Object)
-        Dim values As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        Using conn As New OdbcConnection(site.Manager.ConnString)
-            conn.Open()
-            Using r As OdbcDataReader = New OdbcCommand("SELECT * FROM " & table & " WHERE 0 = 1", conn).ExecuteReader()
-                For i As Integer = 0 To r.FieldCount - 1
-                    values("[" & r.GetName(i) & "]") = If(r.GetFieldType(i) Is GetType(String), "''", "0")
-                Next
-            End Using
-        End Using
-        For i As Integer = 0 To given.Length - 1 Step 2
-            values("[" & CStr(given(i)) & "]") = If(TypeOf given(i + 1) Is String, "'" & CStr(given(i + 1)) & "'", CStr(given(i + 1)))
-        Next
-        site.Exec(String.Format("INSERT INTO {0} ({1}) VALUES ({2})", table, String.Join(",", values.Keys), String.Join(",", values.Values)))
-    End Sub
-
     Private Shared Sub Section(ByVal site As TestSite, ByVal id As Integer, ByVal parent As Integer, ByVal text As String, ByVal ParamArray more() As Object)
-        Seed(site, "[Catalog Section]", {"nSectionID", id, "nParentSectionID", parent, "Section text", text, "Status", "N"}.Concat(more).ToArray())
+        site.Seed("[Catalog Section]", {"nSectionID", id, "nParentSectionID", parent, "Section text", text, "Status", "N"}.Concat(more).ToArray())
     End Sub
 
     Private Shared Sub Product(ByVal site As TestSite, ByVal ref As String, ByVal sectionID As Integer, ByVal ParamArray more() As Object)
-        Seed(site, "Product", {"Product Reference", ref, "nParentSectionID", sectionID, "Status", "N", "Short description", ref,
+        site.Seed("Product", {"Product Reference", ref, "nParentSectionID", sectionID, "Status", "N", "Short description", ref,
                                "nProductType", If(ref.Contains("!"), 1, 0)}.Concat(more).ToArray())
     End Sub
 
     Private Shared Sub Udv(ByVal site As TestSite, ByVal id As Integer, ByVal variableID As Integer, ByVal contentID As String, ByVal value As String)
-        Seed(site, "UserDefinedProperties", "nID", id, "nVariableID", variableID, "sContentID", contentID, "sValue", value, "nContentLevel", 2)
+        site.Seed("UserDefinedProperties", "nID", id, "nVariableID", variableID, "sContentID", contentID, "sValue", value, "nContentLevel", 2)
     End Sub
 
     Private Shared Sub Prop(ByVal site As TestSite, ByVal id As Integer, ByVal ref As String, ByVal type As Integer, ByVal sequence As Integer,
                             Optional ByVal parent As Integer = 0, Optional ByVal string1 As String = "")
-        Seed(site, "ProductProperties", "nPropertyID", id, "sProductRef", ref, "nType", type, "nSequence", sequence,
+        site.Seed("ProductProperties", "nPropertyID", id, "sProductRef", ref, "nType", type, "nSequence", sequence,
              "nParentPropertyID", parent, "sString1", string1, "sStatus", "N")
     End Sub
 

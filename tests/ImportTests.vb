@@ -6,33 +6,16 @@ Imports System.Windows.Forms
 Public Class ImportTests
 
 #Region "Helpers"
-    ''' <summary>Inserts a row with every column 0 or '' except the given name/value pairs.</summary>
-    Private Shared Sub Seed(ByVal site As TestSite, ByVal table As String, ByVal ParamArray given() As Object)
-        Dim values As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        Using conn As New OdbcConnection(site.Manager.ConnString)
-            conn.Open()
-            Using r As OdbcDataReader = New OdbcCommand("SELECT * FROM " & table & " WHERE 0 = 1", conn).ExecuteReader()
-                For i As Integer = 0 To r.FieldCount - 1
-                    values("[" & r.GetName(i) & "]") = If(r.GetFieldType(i) Is GetType(String), "''", "0")
-                Next
-            End Using
-        End Using
-        For i As Integer = 0 To given.Length - 1 Step 2
-            values("[" & CStr(given(i)) & "]") = If(TypeOf given(i + 1) Is String, "'" & CStr(given(i + 1)) & "'", CStr(given(i + 1)))
-        Next
-        site.Exec(String.Format("INSERT INTO {0} ({1}) VALUES ({2})", table, String.Join(",", values.Keys), String.Join(",", values.Values)))
-    End Sub
-
     ''' <summary>A site with the first section and property rows the next-id lookups need.</summary>
     Private Shared Function NewSite() As TestSite
         Dim site As New TestSite
-        Seed(site, "[Catalog Section]", "nSectionID", 1, "Section text", "Shoes", "sSectionDescription", "Our shoes", "Status", "N")
-        Seed(site, "UserDefinedProperties", "nID", 1, "nVariableID", 1, "sContentID", "site", "sStatus", "N")
+        site.Seed("[Catalog Section]", "nSectionID", 1, "Section text", "Shoes", "sSectionDescription", "Our shoes", "Status", "N")
+        site.Seed("UserDefinedProperties", "nID", 1, "nVariableID", 1, "sContentID", "site", "sStatus", "N")
         Return site
     End Function
 
     Private Shared Sub SeedProduct(ByVal site As TestSite, ByVal ref As String, Optional ByVal price As Integer = 100)
-        Seed(site, "Product", "Product Reference", ref, "Price", price, "Status", "N", "Short description", ref)
+        site.Seed("Product", "Product Reference", ref, "Price", price, "Status", "N", "Short description", ref)
     End Sub
 
     ''' <summary>An import file row: 38 columns, the given index/value pairs set.</summary>
@@ -118,7 +101,7 @@ Public Class ImportTests
     <Fact>
     Public Sub ImportUpdatesAnExistingProductInItsExistingSection()
         Dim site As TestSite = NewSite()
-        Seed(site, "[Catalog Section]", "nSectionID", 7, "Section text", "Boots", "nParentSectionID", 1, "sSectionDescription", "All boots", "Catalogue section sequence", 4)
+        site.Seed("[Catalog Section]", "nSectionID", 7, "Section text", "Boots", "nParentSectionID", 1, "sSectionDescription", "All boots", "Catalogue section sequence", 4)
         SeedProduct(site, "B1", 100)
         Import(WriteCsv(site, ProductRow("B1", "1250")))
         Assert.Equal("1250|7", site.Scalar("SELECT Price || '|' || nParentSectionID FROM Product WHERE [Product Reference] = 'B1'"))
@@ -192,7 +175,7 @@ Public Class ImportTests
             SeedProduct(site, ref)
         Next
         ' P1's stored band 2 price (a pricing row is type 4, as the catalogue tree reads it).
-        Seed(site, "ProductProperties", "nPropertyID", 1, "sProductRef", "P1", "nType", 4, "nValue1", 2, "nValue2", 500, "sStatus", "N")
+        site.Seed("ProductProperties", "nPropertyID", 1, "sProductRef", "P1", "nType", 4, "nValue1", 2, "nValue2", 500, "sStatus", "N")
         Dim form As SellerDeckSpreadSheetImporter = SpreadSheetForm(site)
         form.cbPrice3.SelectedItem = 5
         form.cbNewProducts.Checked = True
@@ -237,9 +220,9 @@ Public Class ImportTests
         Dim site As TestSite = NewSite()
         SeedProduct(site, "P1")
         SeedProduct(site, "P2")
-        Seed(site, "Variable", "nID", 66001, "sName", "Brand", "nPlaceOfSetting", 8)
-        Seed(site, "Variable", "nID", 66002, "sName", "Colour", "nPlaceOfSetting", 8)
-        Seed(site, "UserDefinedProperties", "nID", 2, "nVariableID", 66001, "sValue", "Old", "sContentID", "P2", "nContentLevel", 2, "sStatus", "N")
+        site.Seed("Variable", "nID", 66001, "sName", "Brand", "nPlaceOfSetting", 8)
+        site.Seed("Variable", "nID", 66002, "sName", "Colour", "nPlaceOfSetting", 8)
+        site.Seed("UserDefinedProperties", "nID", 2, "nVariableID", 66001, "sValue", "Old", "sContentID", "P2", "nContentLevel", 2, "sStatus", "N")
         Dim form As New SellerDeckGoogleBaseTool
         form.Show()
         form.myDatabaseManager = site.Manager
@@ -265,7 +248,7 @@ Public Class ImportTests
         SeedProduct(site, "P2")
         Dim rows As String() = {"P1:66135", "P1:66135", "P1:66135", "P2:66135", "P1:66063", "P1:1"}
         For i As Integer = 0 To rows.Length - 1
-            Seed(site, "UserDefinedProperties", "nID", i + 2, "sContentID", rows(i).Split(":"c)(0), "nVariableID", CInt(rows(i).Split(":"c)(1)), "sStatus", "N")
+            site.Seed("UserDefinedProperties", "nID", i + 2, "sContentID", rows(i).Split(":"c)(0), "nVariableID", CInt(rows(i).Split(":"c)(1)), "sStatus", "N")
         Next
         Dim form As New SellerDeckGoogleBaseTool
         form.myDatabaseManager = site.Manager
@@ -280,9 +263,9 @@ Public Class ImportTests
         Dim site As TestSite = NewSite()
         SeedProduct(site, "P1")
         SeedProduct(site, "P2")
-        Seed(site, "Variable", "nID", 66001, "sName", "Brand", "nPlaceOfSetting", 8)
-        Seed(site, "Variable", "nID", 66010, "sName", "EAN code", "nPlaceOfSetting", 8)
-        Seed(site, "UserDefinedProperties", "nID", 2, "nVariableID", 66010, "sValue", "111", "sContentID", "P2", "nContentLevel", 2, "sStatus", "N")
+        site.Seed("Variable", "nID", 66001, "sName", "Brand", "nPlaceOfSetting", 8)
+        site.Seed("Variable", "nID", 66010, "sName", "EAN code", "nPlaceOfSetting", 8)
+        site.Seed("UserDefinedProperties", "nID", 2, "nVariableID", 66010, "sValue", "111", "sContentID", "P2", "nContentLevel", 2, "sStatus", "N")
         Dim form As New BarCodeUpdater
         form.Show() ' the site's product variables fill cbVariable, the EAN one chosen
         SetRow(form.DataGridView1, "P1", "5012345678900")

@@ -47,4 +47,20 @@ Friend Class TestSite
             End Using
         End Using
     End Function
+    ''' <summary>Inserts a row with every column 0 or '' except the given name/value pairs.</summary>
+    Sub Seed(ByVal table As String, ByVal ParamArray given() As Object)
+        Dim values As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Using conn As New OdbcConnection(Manager.ConnString)
+            conn.Open()
+            Using r As OdbcDataReader = New OdbcCommand("SELECT * FROM " & table & " WHERE 0 = 1", conn).ExecuteReader()
+                For i As Integer = 0 To r.FieldCount - 1
+                    values("[" & r.GetName(i) & "]") = If(r.GetFieldType(i) Is GetType(String), "''", "0")
+                Next
+            End Using
+        End Using
+        For i As Integer = 0 To given.Length - 1 Step 2
+            values("[" & CStr(given(i)) & "]") = If(TypeOf given(i + 1) Is String, "'" & CStr(given(i + 1)) & "'", CStr(given(i + 1)))
+        Next
+        Exec(String.Format("INSERT INTO {0} ({1}) VALUES ({2})", table, String.Join(",", values.Keys), String.Join(",", values.Values)))
+    End Sub
 End Class
