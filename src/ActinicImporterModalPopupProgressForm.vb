@@ -3,7 +3,7 @@ Imports peldeTro.garvidex.Actinic.BLL
 ''' <summary>
 ''' Progress window of the import. ActinicImporterForm shows it, sets its own myDatabaseManager and
 ''' calls StartImportProgress, which starts BackgroundWorker1; when the import ends its result is
-''' reported and the window closes.
+''' reported and the window closes. Cancel stops the import after the current row.
 ''' </summary>
 Public Class ActinicImporterModalPopupProgressForm
 
@@ -22,6 +22,11 @@ Public Class ActinicImporterModalPopupProgressForm
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         e.Result = ImportManager.RunGalleviaImport(Me)
+        e.Cancel = BackgroundWorker1.CancellationPending
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        BackgroundWorker1.CancelAsync()
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

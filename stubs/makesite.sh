@@ -7,7 +7,7 @@
 #   HKCU\Software\Actinic\<version>\Sites\<siteName>   Path = <folder> (absolute), Name = <siteName>
 # Usage: makesite.sh <folder> [siteName (default: folder's name)] [version (default 2014)]
 # An ActinicCatalog.mdb already in <folder> is replaced by an empty one.
-# Needs Debian packages sqlite3 and mono-devel (for the csharp tool).
+# Needs Debian package sqlite3.
 set -e
 [ -n "$1" ] || { echo "usage: $0 <folder> [siteName] [Catalog9|Catalog10|Catalog11|2013|2014]" >&2; exit 2; }
 here=$(cd "$(dirname "$0")" && pwd)
@@ -24,25 +24,22 @@ esac
 rm -f "$folder/ActinicCatalog.mdb"
 sqlite3 "$folder/ActinicCatalog.mdb" < "$here/catalog.sql"
 
-# Written through Mono so that its registry files (~/.mono/registry) are in its own format,
-# flushed at once (Mono may write them on a timer), then read back by a second process (the
-# csharp tool exits 0 even on errors).
-export SITE_VERSION=$version SITE_KEY="Software\\Actinic\\$version" SITE_NUMBER=$number SITE_NAME=$site SITE_PATH=$folder
-csharp -e '
-using (var k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(System.Environment.GetEnvironmentVariable("SITE_KEY"))) {
-    k.SetValue("Version", System.Environment.GetEnvironmentVariable("SITE_NUMBER"));
-    k.SetValue("Name", System.Environment.GetEnvironmentVariable("SITE_VERSION"));
-    using (var s = k.CreateSubKey(@"Sites\" + System.Environment.GetEnvironmentVariable("SITE_NAME")))
-    {
-        s.SetValue("Path", System.Environment.GetEnvironmentVariable("SITE_PATH"));
-        s.SetValue("Name", System.Environment.GetEnvironmentVariable("SITE_NAME"));
-        s.Flush();
-    }
-    k.Flush();
-}'
-back=$(csharp -e '
-using (var k = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(System.Environment.GetEnvironmentVariable("SITE_KEY")))
-using (var s = k.OpenSubKey(@"Sites\" + System.Environment.GetEnvironmentVariable("SITE_NAME")))
-    System.Console.Write(k.GetValue("Version") + " " + s.GetValue("Path"));')
-[ "$back" = "$number $folder" ] || { echo "registry check failed: $back" >&2; exit 1; }
+# Mono keeps each registry key as a folder under ~/.mono/registry/CurrentUser, its path in
+# lower case, holding the key's values in values.xml.
+xml() { printf '%s' "$1" | sed -e 's/&/\&amp;/g' -e 's/</\&lt;/g' -e 's/>/\&gt;/g'; }
+key=$HOME/.mono/registry/CurrentUser/software/actinic/$(printf '%s' "$version" | tr '[:upper:]' '[:lower:]')
+siteKey=$key/sites/$(printf '%s' "$site" | tr '[:upper:]' '[:lower:]')
+mkdir -p "$siteKey"
+cat > "$key/values.xml" <<XML
+<values>
+<value name="Version" type="string">$number</value>
+<value name="Name" type="string">$(xml "$version")</value>
+</values>
+XML
+cat > "$siteKey/values.xml" <<XML
+<values>
+<value name="Path" type="string">$(xml "$folder")</value>
+<value name="Name" type="string">$(xml "$site")</value>
+</values>
+XML
 echo "site $site ($version) at $folder"

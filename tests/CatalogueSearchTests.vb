@@ -212,8 +212,8 @@ Public Class CatalogueSearchTests
     End Sub
 
     ''' <summary>Each link as product&gt;linked product:order, sorted.</summary>
-    Private Shared Function Links(ByVal site As TestSite, ByVal table As String, ByVal linked As String, Optional ByVal order As Boolean = True) As String
-        Return Value(site, String.Format("SELECT group_concat(r, ',') FROM (SELECT sProductRef || '>' || {1} || {2} AS r FROM {0} ORDER BY 1)", table, linked, If(order, "':' || nOrder", "''")))
+    Private Shared Function Links(ByVal site As TestSite, ByVal table As String, ByVal linked As String) As String
+        Return Value(site, String.Format("SELECT group_concat(r, ',') FROM (SELECT sProductRef || '>' || {1} || ':' || nOrder AS r FROM {0} ORDER BY 1)", table, linked))
     End Function
 
     <Fact>
@@ -235,7 +235,7 @@ Public Class CatalogueSearchTests
             form.rbClear.Checked = True
             Check(form.tvLeft, "HAT-02")
             Assert.Equal({"4 products assigned"}, Answering(Sub() Run(form, "Button2_Click", form.btnRightToLeft, EventArgs.Empty)))
-            Assert.Equal("HAT-01>SH-01,HAT-01>SH-02,HAT-02>SH-01,HAT-02>SH-02", Links(site, "RelatedProducts", "sRelatedProductRef", False))
+            Assert.Equal("HAT-01>SH-01:0,HAT-01>SH-02:1,HAT-02>SH-01:0,HAT-02>SH-02:1", Links(site, "RelatedProducts", "sRelatedProductRef"))
         End Using
     End Sub
 
@@ -268,11 +268,12 @@ Public Class CatalogueSearchTests
             Assert.Equal("HAT-01>X:5,SH-01>BAG:0,SH-01>HAT-01:1,SH-02>HAT-01:0", Links(site, t(0), t(1)))
         Next
 
-        ' Clear and add empties the target's list first; the assigned product's own list stays.
-        Assert.Equal(1, AlsoBoughtManager.ClearAndAddNewProducts(conn, New List(Of String) From {"SH-02"}, New List(Of String) From {"SH-01"}))
-        Assert.Equal(1, RelatedProductManager.ClearAndAddNewProducts(conn, New List(Of String) From {"SH-02"}, New List(Of String) From {"SH-01"}))
+        ' Clear and add empties the target's list first and numbers its new links 0, 1, ...; the
+        ' assigned products' own lists stay.
+        Assert.Equal(2, AlsoBoughtManager.ClearAndAddNewProducts(conn, New List(Of String) From {"SH-02", "HAT-01"}, New List(Of String) From {"SH-01"}))
+        Assert.Equal(2, RelatedProductManager.ClearAndAddNewProducts(conn, New List(Of String) From {"SH-02", "HAT-01"}, New List(Of String) From {"SH-01"}))
         For Each t In {({"AlsoBought", "sAlsoBoughtRef"}), ({"RelatedProducts", "sRelatedProductRef"})}
-            Assert.Equal("HAT-01>X:5,SH-01>SH-02:0,SH-02>HAT-01:0", Links(site, t(0), t(1)))
+            Assert.Equal("HAT-01>X:5,SH-01>HAT-01:1,SH-01>SH-02:0,SH-02>HAT-01:0", Links(site, t(0), t(1)))
         Next
     End Sub
 

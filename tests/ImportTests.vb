@@ -86,6 +86,36 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub CancelStopsTheImportAfterTheCurrentRowAndSavesWhatWasRead()
+        Dim site As TestSite = NewSite()
+        Dim before As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Try
+            Dim importer As New ActinicImporterForm
+            importer.Show()
+            importer.tbCSVfile.Text = WriteCsv(site, ProductRow("B1", "1"), ProductRow("B2", "2"), ProductRow("B3", "3"))
+            Dim popup As ActinicImporterModalPopupProgressForm = Nothing
+            Dim cancelled As Boolean = False
+            ' The catalogue is locked while Cancel is pressed, so the worker is still on the first row.
+            Using lock As New OdbcConnection(site.Manager.ConnString)
+                lock.Open()
+                Call New OdbcCommand("BEGIN EXCLUSIVE", lock).ExecuteNonQuery()
+                importer.btnRun.PerformClick()
+                popup = peldeTro.My.MyProject.Forms.ActinicImporterModalPopupProgressForm
+                AddHandler popup.BackgroundWorker1.RunWorkerCompleted, Sub(s, e) cancelled = e.Cancelled
+                popup.btnCancel.PerformClick()
+                Call New OdbcCommand("COMMIT", lock).ExecuteNonQuery()
+            End Using
+            OrderAndShellTests.WhileModal(Sub() OrderAndShellTests.PumpUntil(Function() popup.IsDisposed), Sub(box) box.Close())
+            Assert.True(cancelled)
+            Assert.Equal("B1", site.Scalar("SELECT group_concat([Product Reference]) FROM Product"))
+            importer.Close()
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CsvHeaderRowAndRowsWithEmptyColumn1AreSkipped()
         Dim site As TestSite = NewSite()
         Dim rows As ArrayList = ImportManager.ConvertCSVToArray(WriteCsv(site, ProductRow("B1", "5"), CsvRow(0, "Shoes", 5, "X1")))

@@ -49,7 +49,7 @@ Public Class OrderAndShellTests
         Return form
     End Function
 
-    Private Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
+    Friend Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
         Dim until As Date = Date.Now.AddSeconds(10)
         While Not done() AndAlso Date.Now < until
             Application.DoEvents()
@@ -59,7 +59,7 @@ Public Class OrderAndShellTests
     End Sub
 
     ''' <summary>Runs act while a timer on this thread answers the modal window act opens.</summary>
-    Private Shared Sub WhileModal(ByVal act As Action, ByVal answer As Action(Of Form))
+    Friend Shared Sub WhileModal(ByVal act As Action, ByVal answer As Action(Of Form))
         Using t As New System.Windows.Forms.Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    Dim modal As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
@@ -174,6 +174,10 @@ Public Class OrderAndShellTests
         Assert.Equal("37.50", stock(0).TotalSalesRevenue)
         Dim sales As SalesReportItemList = CustomisedManager.CyviTiaSalesReport(form)
         Assert.Equal({"P1-38 3 300 38"}, sales.Select(Function(s) s.ProdRef & " " & s.Qty & " " & s.Total & s.Size))
+        ' An order on the From day counts toward TotalSold.
+        AddOrder(site, 4, "N", 10, 40, 1, "P1 4")
+        form.dtpStockReportFromDate.Value = Date.Today.AddDays(-40)
+        Assert.Equal(7, CustomisedManager.CyviTiaStockReporter(form)(0).TotalSold)
         form.Close()
     End Sub
 

@@ -743,9 +743,9 @@ Public Class CustomisedManager
   Dim sixtyDayCount As Long = 0
   Dim nowDate As Date
   Dim dayCounterstartDate As Date = myForm.dtpStockReportFromDate.Value.ToShortDateString & " 00:00:00"
-  ' The day count runs from the from-date to today, not to the to-date. Example: a from-date 60
-  ' days ago gives 60 even if the to-date is a week back.
-  sixtyDayCount = DateDiff(DateInterval.Day, CDate(myForm.dtpStockReportFromDate.Value.ToShortDateString & " 00:00:00"), Date.Today)
+  ' The day count runs from the from-date through the to-date, both days included, so TotalSold
+  ' counts every order fetched. Example: from 11/15 to 12/15 gives 31.
+  sixtyDayCount = DateDiff(DateInterval.Day, CDate(myForm.dtpStockReportFromDate.Value.ToShortDateString & " 00:00:00"), myForm.dtpStockReportToDate.Value.Date) + 1
   nowDate = CDate(myForm.dtpStockReportToDate.Value.ToShortDateString & " 23:59:59")
   Dim nCount As Integer = 0
   Dim myProdRefs() As String = myForm.lblProdRefSummary.Text.Split(",")

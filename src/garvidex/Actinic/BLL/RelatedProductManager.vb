@@ -18,12 +18,12 @@ Namespace garvidex.Actinic.BLL
         Shared Function ClearAndAddNewProducts(ByVal myConnectionString As String, ByVal fromList As List(Of String), ByVal toList As List(Of String)) As Integer
             Dim AddCount As Integer = 0
             DeleteForProducts(myConnectionString, toList)
-            For Each prodRefFrom As String In fromList
-                ' Order restarts at 0 for each fromList reference and advances only after a
-                ' successful insert. With toList [A, B, C] and fromList [B], A gets 0 and C gets
-                ' 1.
+            For Each prodRef As String In toList
+                ' Each toList reference's links are numbered from 0 in fromList order; the order
+                ' advances only after a successful insert. With fromList [A, B, C] and toList [B],
+                ' A gets 0 and C gets 1.
                 Dim order As Integer = 0
-                For Each prodRef As String In toList
+                For Each prodRefFrom As String In fromList
                     If Not prodRefFrom.Equals(prodRef) Then
                         ' An exception from one insert is swallowed so the remaining pairs are
                         ' still tried. That pair neither advances the order nor adds to the count.
