@@ -3,7 +3,8 @@ Imports peldeTro.garvidex.Actinic.BLL
 ''' <summary>
 ''' Progress window of the import. ActinicImporterForm shows it, sets its own myDatabaseManager and
 ''' calls StartImportProgress, which starts BackgroundWorker1; when the import ends its result is
-''' reported and the window closes. Cancel stops the import after the current row.
+''' reported and the window closes. Cancel stops the import after the current row while rows are
+''' read; the products read are still saved.
 ''' </summary>
 Public Class ActinicImporterModalPopupProgressForm
 
@@ -22,7 +23,7 @@ Public Class ActinicImporterModalPopupProgressForm
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         e.Result = ImportManager.RunGalleviaImport(Me)
-        e.Cancel = BackgroundWorker1.CancellationPending
+        e.Cancel = ImportManager.Stopped
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

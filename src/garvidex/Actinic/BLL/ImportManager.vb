@@ -12,6 +12,8 @@ Namespace garvidex.Actinic.BLL
 
         Public Shared prodList As New ProductList
         Public Shared secList As New SectionList
+        ''' <summary>True when a cancel stopped the last run's reading of rows.</summary>
+        Public Shared Stopped As Boolean
 
         ''' <summary>
         ''' The order is: check the file, read its rows, check the database, build the products,
@@ -24,6 +26,7 @@ Namespace garvidex.Actinic.BLL
             Dim csvFile As String = mainForm.Importer.tbCSVfile.Text
             Dim myDatabaseManager As DatabaseManager = mainForm.Importer.myDatabaseManager
             prodList.Clear()
+            Stopped = False
 
             If Not checkFileContents(csvFile) Then
                 Throw New Exception("Error with the CSV file.Please check the format")
@@ -186,6 +189,7 @@ Namespace garvidex.Actinic.BLL
                 ' already written remain.
                 If MainForm.BackgroundWorker1.CancellationPending Then
                     MainForm.BackgroundWorker1.CancelAsync()
+                    Stopped = True
                     Return
                 Else
                     ' The percentage is taken before fCount is incremented, so 4 rows report 0,
