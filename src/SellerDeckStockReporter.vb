@@ -175,14 +175,14 @@ Public Class SellerDeckStockReporter
 #Region "Printing Code Section"
     ' Button on form to show print preview
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim setpagedia As New PageSetupDialog
+        Dim page As Printing.PageSettings = PrintDocument1.DefaultPageSettings
+        setpagedia.PageSettings = page
+        setpagedia.ShowDialog()
+
         Dim printPreview As New PrintPreviewDialog
         printPreview.Document = PrintDocument1
         printPreview.ShowDialog()
-
-        Dim setpagedia As New PageSetupDialog
-        Dim page As New Printing.PageSettings
-        setpagedia.PageSettings = page
-        setpagedia.ShowDialog()
 
     End Sub
 
@@ -280,6 +280,10 @@ Public Class SellerDeckStockReporter
         ' the later pages of the same job.
         If nPageNo = 1 Then
 
+            ColPoints.Clear()
+            ColWidth.Clear()
+            ColTypes.Clear()
+
             For Each oColumn As DataGridViewColumn In DataGridView1.Columns
 
                 ' Each column is scaled by the margin width over the total grid width so the
@@ -309,7 +313,7 @@ Public Class SellerDeckStockReporter
             ' When the next row would cross the bottom margin, the page ends without consuming
             ' nRowPos, so that row is printed first on the next page. Setting HasMorePages makes
             ' PrintDocument raise PrintPage again.
-            If y + nHeight >= e.MarginBounds.Height + e.MarginBounds.Top Then
+            If y + nHeight * 2 > e.MarginBounds.Height + e.MarginBounds.Top Then
 
                 DrawFooter(e, RowsPerPage)
 
@@ -355,7 +359,7 @@ Public Class SellerDeckStockReporter
 
                         ' This prints the cell's raw value, not its formatted text, so prices
                         ' appear in pence rather than as the currency shown in the grid.
-                        e.Graphics.DrawString(oCell.Value.ToString, oCell.InheritedStyle.Font, New SolidBrush(oCell.InheritedStyle.ForeColor), New RectangleF(ColPoints(i), y, ColWidth(i), nHeight), oStringFormat)
+                        e.Graphics.DrawString(Convert.ToString(oCell.Value), oCell.InheritedStyle.Font, New SolidBrush(oCell.InheritedStyle.ForeColor), New RectangleF(ColPoints(i), y, ColWidth(i), nHeight), oStringFormat)
 
                     ElseIf ColTypes(i) Is GetType(DataGridViewButtonColumn) Then
 
@@ -422,11 +426,16 @@ Public Class SellerDeckStockReporter
     Private Sub DrawFooter(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal RowsPerPage As Int32)
 
         ' Total pages is the row count divided by the rows drawn on this page, rounded up. For
-        ' example, 45 rows with 20 on the page gives "1 of 3".
-        Dim sPageNo As String = nPageNo.ToString + " of " + Math.Ceiling(DataGridView1.Rows.Count / RowsPerPage).ToString
+        ' example, 45 rows with 20 on the page gives "1 of 3". On the last page the total is
+        ' this page's number.
+        Dim sTotalPages As String = Math.Ceiling(DataGridView1.Rows.Count / RowsPerPage).ToString
+        If nRowPos >= DataGridView1.Rows.Count Then
+            sTotalPages = nPageNo.ToString
+        End If
+        Dim sPageNo As String = nPageNo.ToString + " of " + sTotalPages
 
         ' Draw the user name at the bottom of the page
-        e.Graphics.DrawString(sUserName, DataGridView1.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(sPageNo, DataGridView1.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 7)
+        e.Graphics.DrawString(sUserName, DataGridView1.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(sUserName, DataGridView1.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 7)
 
         ' print date and time at the bottom of the page
         e.Graphics.DrawString(Now.ToLongDateString + " " + Now.ToShortTimeString(), DataGridView1.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + e.MarginBounds.Height + 7)
