@@ -26,7 +26,9 @@ Public Class SellerDeckTraddeOrderingTool
             Me.Invoke(d, New Object() {Label, text})
 
         Else
-            Label.Text = text
+            ' The strip draws no Text of its own, so the message goes into a status label on it.
+            If Not Label.Items.ContainsKey("tsStatus") Then Label.Items.Add(text).Name = "tsStatus"
+            Label.Items("tsStatus").Text = text
         End If
 
     End Sub

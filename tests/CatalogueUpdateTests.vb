@@ -209,7 +209,7 @@ Public Class CatalogueUpdateTests
         Prop(site, 21, "INK1", 8, 6, 0, "10:12")
         Dim form = Open(Of SellerDeckTraddeOrderingTool)(site)
         RunWorker(form)
-        Assert.Equal("There were 2 permuations' orders updated", form.ssMainForm.Text)
+        Assert.Equal("There were 2 permuations' orders updated", form.ssMainForm.Items("tsStatus").Text)
         Assert.Equal("20:1,21:0", Value(site, "SELECT group_concat(nPropertyID || ':' || nSequence) FROM (SELECT * FROM ProductProperties WHERE nType = 8 ORDER BY 1)"))
     End Sub
 
