@@ -101,11 +101,10 @@ Public Class SellerDeckUpsellMarketing
 
         For Each node In treeNode.Nodes
             node.Checked = nodeChecked
-            If sectionListString = "" Then
-                sectionListString = node.Name.ToString()
-            Else
-                sectionListString = sectionListString + "," + node.Name.ToString()
-            End If
+            Dim names As New List(Of String)(sectionListString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
+            names.Remove(node.Name.ToString())
+            If nodeChecked Then names.Add(node.Name.ToString())
+            sectionListString = String.Join(",", names.ToArray())
 
             If node.Nodes.Count > 0 Then
                 Me.CheckAllChildNodes(node, nodeChecked)
