@@ -606,7 +606,7 @@ Namespace garvidex.Actinic.BLL
 
             Dim lpp As New ProductPropertyList
 
-            components = _components.FindAll(New PredicateWrapper(Of ProductProperty, Integer)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, Integer)(AddressOf IsPropertyProdRef)))
+            components = _components.FindAll(New PredicateWrapper(Of ProductProperty, String)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, String)(AddressOf IsPropertyProdRef)))
 
             For Each pp As ProductProperty In components
                 lpp.Add(pp)
@@ -624,7 +624,7 @@ Namespace garvidex.Actinic.BLL
 
             Dim lpp As New ProductPropertyList
 
-            attributes = _attributes.FindAll(New PredicateWrapper(Of ProductProperty, Integer)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, Integer)(AddressOf IsPropertyProdRef)))
+            attributes = _attributes.FindAll(New PredicateWrapper(Of ProductProperty, String)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, String)(AddressOf IsPropertyProdRef)))
 
             For Each pp As ProductProperty In attributes
                 lpp.Add(pp)
@@ -640,7 +640,7 @@ Namespace garvidex.Actinic.BLL
 
             Dim lpp As New ProductPropertyList
 
-            choices = _choices.FindAll(New PredicateWrapper(Of ProductProperty, Integer)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, Integer)(AddressOf IsPropertyProdRef)))
+            choices = _choices.FindAll(New PredicateWrapper(Of ProductProperty, String)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, String)(AddressOf IsPropertyProdRef)))
 
             For Each pp As ProductProperty In choices
                 lpp.Add(pp)
@@ -656,7 +656,7 @@ Namespace garvidex.Actinic.BLL
 
             Dim lpp As New ProductPropertyList
 
-            permutes = _permutations.FindAll(New PredicateWrapper(Of ProductProperty, Integer)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, Integer)(AddressOf IsPropertyProdRef)))
+            permutes = _permutations.FindAll(New PredicateWrapper(Of ProductProperty, String)(prodRef, New PredicateWrapperDelegate(Of ProductProperty, String)(AddressOf IsPropertyProdRef)))
 
             For Each pp As ProductProperty In permutes
                 lpp.Add(pp)
@@ -667,7 +667,7 @@ Namespace garvidex.Actinic.BLL
             Return lpp
         End Function
 
-        Public Function IsPropertyProdRef(ByVal prodProp As ProductProperty, ByVal argument As Integer) As Boolean
+        Public Function IsPropertyProdRef(ByVal prodProp As ProductProperty, ByVal argument As String) As Boolean
             Return prodProp.sProductReference = argument
         End Function
 
