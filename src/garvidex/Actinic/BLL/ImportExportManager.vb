@@ -33,19 +33,25 @@ Namespace garvidex.Actinic.BLL
             End If
 
             ' Rows.Count includes the grid's blank new row when adding rows is allowed, so that
-            ' row is written and counted too.
-            For i As Integer = 0 To DataGridView.Rows.Count - 1
-                newLine = ""
-                For j As Integer = 0 To cnt
-                    newLine += _
-                        Replace(DataGridView.Rows.Item(i).Cells(j).Value, delim, "") & _
-                    IIf(j < cnt, delim, "")
+            ' row is skipped and not counted.
+            Dim intRowsExported As Integer = 0
+            Try
+                For i As Integer = 0 To DataGridView.Rows.Count - 1
+                    If DataGridView.Rows.Item(i).IsNewRow Then Continue For
+                    newLine = ""
+                    For j As Integer = 0 To cnt
+                        newLine += _
+                            Replace(DataGridView.Rows.Item(i).Cells(j).Value, delim, "") & _
+                        IIf(j < cnt, delim, "")
+                    Next
+                    sw.WriteLine(newLine)
+                    intRowsExported += 1
                 Next
-                sw.WriteLine(newLine)
-            Next
-            sw.Close()
+            Finally
+                sw.Close()
+            End Try
             MsgBox("Export complete." & vbNewLine & _
-                "There were " & DataGridView.Rows.Count & " rows exported.")
+                "There were " & intRowsExported & " rows exported.")
         End Sub
     End Class
 End Namespace
