@@ -310,17 +310,19 @@ Public Class ProductManager
     Public Shared Function Save(ByVal myConnectionString As String, _
                      ByVal aProduct As Product) As Boolean
 
+        Dim success As Boolean = False
         ' Existence is decided by ProductReference alone. A product whose reference is already
         ' stored is updated and never inserted again.
         If DoesProductExist(myConnectionString, aProduct.ProductReference) = True Then
-            Update(myConnectionString, aProduct)
+            success = Update(myConnectionString, aProduct)
         Else
-            Insert(myConnectionString, aProduct)
+            success = Insert(myConnectionString, aProduct)
         End If
         'save all of its udvs
         For Each aUd As UserDefinedProperty In aProduct.UDPList
             UserDefinedPropertyManager.Save(myConnectionString, aUd)
         Next
+        Return success
 
     End Function
 
