@@ -71,28 +71,29 @@ Public Class CSVReader
             Next
 
             ' Use a StreamReader to read each line from the CSV file
-            Dim oReader As StreamReader = New StreamReader(FileName)
+            Using oReader As StreamReader = New StreamReader(FileName)
 
-            ' Read the first line of the CSV file and discard it if has column names
-            If ColumnNames Then
-                ' When ColumnNames is False, the first line is also loaded as a data row.
-                oReader.ReadLine()
-            End If
+                ' Read the first line of the CSV file and discard it if has column names
+                If ColumnNames Then
+                    ' When ColumnNames is False, the first line is also loaded as a data row.
+                    oReader.ReadLine()
+                End If
 
-            ' Loop through the CSV file and parse each line into a DataRow
-            Dim strLine As String = oReader.ReadLine()
+                ' Loop through the CSV file and parse each line into a DataRow
+                Dim strLine As String = oReader.ReadLine()
 
-            While Not IsNothing(strLine)
-                ' Quotes are removed before splitting, so a comma inside a quoted field still
-                ' splits it into two values.
-                strLine = strLine.Replace("""", "")
-                ' A line with more values than there are columns throws, and the whole call
-                ' returns Nothing.
-                dt.Rows.Add(strLine.Split(","))
-                strLine = oReader.ReadLine()
-            End While
+                While Not IsNothing(strLine)
+                    ' Quotes are removed before splitting, so a comma inside a quoted field still
+                    ' splits it into two values.
+                    strLine = strLine.Replace("""", "")
+                    ' A line with more values than there are columns throws, and the whole call
+                    ' returns Nothing.
+                    dt.Rows.Add(strLine.Split(","))
+                    strLine = oReader.ReadLine()
+                End While
 
-            oReader.Close()
+                oReader.Close()
+            End Using
             Return dt
         Catch ex As Exception
             ' Callers must check for Nothing; no partial table is returned.
