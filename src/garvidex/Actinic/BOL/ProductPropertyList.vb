@@ -10,10 +10,9 @@ Public Class ProductPropertyList
 
 #Region "privates"
     ''' <summary>
-    ''' GetTypeCount fills these counters once and then reuses them. The count properties below
+    ''' GetTypeCount refills these counters on every call. The count properties below
     ''' rescan the list and overwrite the same counters.
     ''' </summary>
-    Private blCounted As Boolean = False
     Private _priceCount As Int32 = 0
     Private _componentCount As Int32 = 0
     Private _attributeCount As Int32 = 0
@@ -67,9 +66,14 @@ Public Class ProductPropertyList
 
 #Region "Methods"
     ''' <summary>
-    ''' Adds onto the counters without clearing them first.
+    ''' Clears the counters, then counts every type in the list.
     ''' </summary>
     Private Sub CountTypes()
+        _priceCount = 0
+        _componentCount = 0
+        _attributeCount = 0
+        _choiceCount = 0
+        _permutationCount = 0
         For Each PropertyItem As ProductProperty In Me
             Select Case PropertyItem.Type
                 Case ProductPropertyType.ProductPricing
@@ -84,9 +88,6 @@ Public Class ProductPropertyList
                 Case ProductPropertyType.Permutation
                     _permutationCount += +1
             End Select
-            ' blCounted is set only inside the loop, so an empty list leaves it False and the next
-            ' call counts again.
-            blCounted = True
         Next
     End Sub
 
@@ -95,9 +96,7 @@ Public Class ProductPropertyList
     ''' </summary>
     Public Function GetTypeCount(ByVal aType As ProductPropertyType)
         Dim iCount As Int32 = 0
-        If blCounted = False Then
-            CountTypes()
-        End If
+        CountTypes()
 
         ' A type that is not listed here returns 0.
         Select Case aType
