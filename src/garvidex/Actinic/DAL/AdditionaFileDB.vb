@@ -118,7 +118,7 @@ Public Class AdditionaFileDB
 
     Using sqlConnect
 
-      Dim sCommand As String = "UPDATE [Additional Files] SET bIncludeFlag=?, sFileName=?, sComment=? WHERE [nID] = '" & aAdditionalFile.nID & "'"
+      Dim sCommand As String = "UPDATE [Additional Files] SET bIncludeFlag=?, sFileName=?, sComment=? WHERE [nID] = " & aAdditionalFile.nID
       ' ODBC fills the ? markers by position, not by name, so the three Parameters.Add calls must
       ' stay in the same order as the markers.
       Dim sqlComm As New Data.Odbc.OdbcCommand(sCommand, sqlConnect)
@@ -196,14 +196,14 @@ Public Class AdditionaFileDB
     If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("bIncludeFlag")) Then
       myItem.bIncludeFlag = CInt(myDataRecord.GetValue(myDataRecord.GetOrdinal("bIncludeFlag")))
     End If
-    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("nValue1")) Then
-      myItem.sFileName = CStr(myDataRecord.GetValue(myDataRecord.GetOrdinal("nValue1")))
+    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("sFileName")) Then
+      myItem.sFileName = CStr(myDataRecord.GetValue(myDataRecord.GetOrdinal("sFileName")))
     End If
-    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("nValue2")) Then
-      myItem.sComment = CStr(myDataRecord.GetValue(myDataRecord.GetOrdinal("nValue2")))
+    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("sComment")) Then
+      myItem.sComment = CStr(myDataRecord.GetValue(myDataRecord.GetOrdinal("sComment")))
     End If
-    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("nSequence")) Then
-      myItem.nID = CInt(myDataRecord.GetValue(myDataRecord.GetOrdinal("nSequence")))
+    If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("nID")) Then
+      myItem.nID = CInt(myDataRecord.GetValue(myDataRecord.GetOrdinal("nID")))
     End If
 
     Return myItem
