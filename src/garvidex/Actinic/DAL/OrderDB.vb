@@ -511,7 +511,7 @@ Public Class OrderDB
 
         Using aConnection
 
-            Dim aSQLString As String = "UPDATE [Order] SET [Magic number]= ?, Version= ? WHERE [Order Sequence Number] = " & aOrder.OrderSequenceNumber
+            Dim aSQLString As String = "UPDATE [Order] SET [Order Number]= ?, Status= ? WHERE [Order Sequence Number] = " & aOrder.OrderSequenceNumber
             Dim aCommand As New OdbcCommand(aSQLString, aConnection)
 
             aCommand.Parameters.Add("@OrderNumber", OdbcType.VarChar)
@@ -541,7 +541,7 @@ Public Class OrderDB
     End Function
 
     ''' <summary>
-    ''' Returns -1 when the insert throws. Otherwise it returns the highest [Order Number Sequence]
+    ''' Returns -1 when the insert throws. Otherwise it returns the highest [Order Sequence Number]
     ''' read back after the insert.
     ''' </summary>
     Public Shared Function Insert(ByVal myConnectionString As String, ByVal aOrder As Order) As Integer
@@ -560,7 +560,7 @@ Public Class OrderDB
             Dim aCommand As New OdbcCommand(aSQLString, aConnection)
 
             aCommand.Parameters.Add("@OrderSequenceNumber", OdbcType.VarChar)
-            aCommand.Parameters("@OrderSequenceNumber").Value = aOrder.OrderSequenceNumber
+            aCommand.Parameters("@OrderSequenceNumber").Value = nSequenceNumber
 
             aCommand.Parameters.Add("@OrderNumber", OdbcType.VarChar)
             aCommand.Parameters("@OrderNumber").Value = aOrder.OrderNumber
@@ -640,7 +640,7 @@ Public Class OrderDB
 
         Using myConnection
 
-            Dim myCommand As New OdbcCommand("SELECT [Order Number Sequence] FROM [Order] ORDER BY [Order Number Sequence] DESC")
+            Dim myCommand As New OdbcCommand("SELECT [Order Sequence Number] FROM [Order] ORDER BY [Order Sequence Number] DESC")
             myCommand.Connection = myConnection
 
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader()
@@ -649,7 +649,7 @@ Public Class OrderDB
 
                 myDataReader.Read()
 
-                Result = CInt(myDataReader("Order Number Sequence")) + 1
+                Result = CInt(myDataReader("Order Sequence Number")) + 1
 
             End Using
             myDataReader.Close()
@@ -661,7 +661,7 @@ Public Class OrderDB
     End Function
 
     ''' <summary>
-    ''' Returns the current maximum [Order Number Sequence] without adding 1. Like GetNextOrderID,
+    ''' Returns the current maximum [Order Sequence Number] without adding 1. Like GetNextOrderID,
     ''' it throws on an empty table.
     ''' </summary>
     Public Shared Function GetMostRecentOrderID(ByVal myConnectionString As String) As Integer
@@ -673,7 +673,7 @@ Public Class OrderDB
 
         Using myConnection
 
-            Dim myCommand As New OdbcCommand("SELECT * FROM [Order] ORDER BY [Order Number Sequence] DESC")
+            Dim myCommand As New OdbcCommand("SELECT * FROM [Order] ORDER BY [Order Sequence Number] DESC")
             myCommand.Connection = myConnection
 
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader()
@@ -682,7 +682,7 @@ Public Class OrderDB
 
                 myDataReader.Read()
 
-                Result = CInt(myDataReader("Order Number Sequence"))
+                Result = CInt(myDataReader("Order Sequence Number"))
 
             End Using
             myDataReader.Close()
