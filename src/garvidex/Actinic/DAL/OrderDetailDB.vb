@@ -102,10 +102,10 @@ Public Class OrderDetailDB
         Using myConnection
             Dim param As System.Data.Odbc.OdbcParameter
 
-            Dim sqlQuery As String = "UPDATE [Order] SET                 " & _
-                                         "[Magic number]= ?, " & _
-                                         "Version= ? " & _
-                                   "WHERE [Order Sequence Number] = ?"
+            Dim sqlQuery As String = "UPDATE [OrderDetail] SET                 " & _
+                                         "OrderSequenceNumber= ?, " & _
+                                         "Status= ? " & _
+                                   "WHERE [OrderDetailID] = ?"
 
             Dim myCommand As New OdbcCommand(sqlQuery, myConnection)
 
@@ -118,7 +118,7 @@ Public Class OrderDetailDB
             param = myCommand.Parameters.Add("@Status", System.Data.Odbc.OdbcType.VarChar)
             param.Value = aOrderDetail.Status
 
-            myCommand.Parameters.AddWithValue("@OrderSequenceNumber", aOrderDetail.OrderSequenceNumber)
+            myCommand.Parameters.AddWithValue("@OrderDetailID", aOrderDetail.OrderDetailID)
 
             Try
                 Dim rowCount As Integer = myCommand.ExecuteNonQuery()
@@ -152,8 +152,8 @@ Public Class OrderDetailDB
             Dim param As System.Data.Odbc.OdbcParameter
 
 
-            Dim sqlQuery As String = "INSERT INTO [Order] ([Magic number], " & _
-                                      "Version VALUES (?,?)"
+            Dim sqlQuery As String = "INSERT INTO [OrderDetail] (OrderSequenceNumber, " & _
+                                      "Status, ProductReference, QuantityOrdered, Price) VALUES (?,?,?,?,?)"
 
             Dim myCommand As New OdbcCommand(sqlQuery, myConnection)
 
@@ -163,6 +163,10 @@ Public Class OrderDetailDB
 
             param = myCommand.Parameters.Add("@Status", System.Data.Odbc.OdbcType.VarChar)
             param.Value = aOrderDetail.Status
+
+            myCommand.Parameters.AddWithValue("@ProductReference", aOrderDetail.ProductReference)
+            myCommand.Parameters.AddWithValue("@QuantityOrdered", aOrderDetail.QuantityOrdered)
+            myCommand.Parameters.AddWithValue("@Price", aOrderDetail.Price)
 
             Try
 
@@ -194,7 +198,7 @@ Public Class OrderDetailDB
         Dim myConnection As New OdbcConnection(myConnectionString)
         myConnection.Open()
         Using myConnection
-            Dim sqlquery As String = "SELECT * FROM [Order] WHERE [OrderDetailID] = ?"
+            Dim sqlquery As String = "SELECT * FROM [OrderDetail] WHERE [OrderDetailID] = ?"
             Dim myCommand As New OdbcCommand(sqlquery)
             myCommand.Connection = myConnection
             myCommand.Parameters.AddWithValue("@OrderDetailID", OrderDetailID)
