@@ -69,7 +69,12 @@ Public Class PersonDB
     Public Shared Function GetListFromIDList(ByVal myConnectionString As String, ByVal IDList As String) As BOL.PersonList
         Dim ret As New BOL.PersonList()
 
-        Const sqlQuery As String = "SELECT * FROM [Person] WHERE ContactID IN (?)" & _
+        Dim idValues As String() = IDList.Split(","c)
+        Dim markers(idValues.Length - 1) As String
+        For i As Integer = 0 To idValues.Length - 1
+            markers(i) = "?"
+        Next
+        Dim sqlQuery As String = "SELECT * FROM [Person] WHERE ContactID IN (" & String.Join(",", markers) & ")" & _
                                      " ORDER BY [ContactID] ASC"
         Dim myConnection As New OdbcConnection(myConnectionString)
         myConnection.Open()
@@ -78,9 +83,11 @@ Public Class PersonDB
 
             Dim myCommand As New OdbcCommand(sqlQuery)
             myCommand.Connection = myConnection
-            ' The whole IDList string is bound as one parameter value, so the driver compares
-            ' ContactID with that single value rather than splitting it into separate IN items.
-            myCommand.Parameters.AddWithValue("@IDList", IDList)
+            ' Each comma-separated ID in IDList is bound as its own parameter value, one per
+            ' ? marker in the IN list.
+            For Each idValue As String In idValues
+                myCommand.Parameters.AddWithValue("@IDList", idValue.Trim())
+            Next
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader
 
 
@@ -114,8 +121,8 @@ Public Class PersonDB
         Using myConnection
             Dim param As System.Data.Odbc.OdbcParameter
 
-            Dim sqlQuery As String = "UPDATE [Person] SET [Magic number]= ?, " & _
-                                         "Version= ? " & _
+            Dim sqlQuery As String = "UPDATE [Person] SET [Name]= ?, " & _
+                                         "[Company]= ? " & _
                                    "WHERE [ContactID] = ?"
 
             Dim myCommand As New OdbcCommand(sqlQuery, myConnection)
@@ -165,8 +172,11 @@ Public Class PersonDB
             Dim param As System.Data.Odbc.OdbcParameter
 
 
-            Dim sqlQuery As String = "INSERT INTO [Person] ([Magic number], " & _
-                                      "Version VALUES (?,?)"
+            Dim sqlQuery As String = "INSERT INTO [Person] ([Name], [Salutation], [Company], [Phone Number], " & _
+                                      "[Fax Number], [Web site], [ContactID], [Address Country], [Email Address], " & _
+                                      "[Address Line 1], [Address Line 2], [Address Line 3], [Address Line 4], [Title], " & _
+                                      "[Postal Code], [sFirstName], [sLastName], [sMobileNumber]) " & _
+                                      "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
 
             Dim myCommand As New OdbcCommand(sqlQuery, myConnection)
 
@@ -224,8 +234,6 @@ Public Class PersonDB
 
             param = myCommand.Parameters.Add("@sMobileNumber", System.Data.Odbc.OdbcType.VarChar)
             param.Value = aPerson.sMobileNumber
-
-            param = myCommand.Parameters.Add("@sMobileNumber", System.Data.Odbc.OdbcType.VarChar)
 
             Try
                 Dim rowCount As Integer = myCommand.ExecuteNonQuery()
