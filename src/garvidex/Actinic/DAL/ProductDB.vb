@@ -110,6 +110,9 @@ Public Shared Function GetProductOriginalList(ByVal myConnectionString As String
       Dim productList As New ProductList
       Dim conn As OdbcConnection
       Dim prodStr As String = String.Empty
+      If prodRefString.Count = 0 Then
+         Return productList
+      End If
       ' Builds one marker per reference, comma-separated. For example, three references give
       ' "?,?,?", so the query reads "IN (?,?,?)".
       For Each prodRef As String In prodRefString
@@ -566,7 +569,7 @@ Public Shared Function GetDuplicateProductListByProdRef(ByVal myConnectionString
 
                   cmd.Parameters.AddWithValue("Status", aProduct.Status)
                   cmd.Parameters.AddWithValue("nParentSectionID", aProduct.nParentSectionID)
-                  cmd.Parameters.AddWithValue("Full description", aProduct.ShortDescription)
+                  cmd.Parameters.AddWithValue("Full description", aProduct.FullDescription)
                   cmd.Parameters.AddWithValue("Price", aProduct.Price)
                   cmd.Parameters.AddWithValue("Short description", aProduct.ShortDescription)
                   cmd.Parameters.AddWithValue("Image FileName", aProduct.ImageFileName)
