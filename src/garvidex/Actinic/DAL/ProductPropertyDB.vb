@@ -115,9 +115,11 @@ Namespace garvidex.Actinic.DAL
                 Dim myReader As OdbcDataReader = dbCommand.ExecuteReader()
                 Using myReader
                     While myReader.Read
-                        ' CStr throws InvalidCastException on DBNull, so a NULL sProductRef in a
-                        ' matching row ends the call with an exception.
-                        strListOfRefs.Add(CStr(myReader("sProductRef")))
+                        ' CStr throws InvalidCastException on DBNull, so a NULL sProductRef is
+                        ' skipped rather than added.
+                        If Not IsDBNull(myReader("sProductRef")) Then
+                            strListOfRefs.Add(CStr(myReader("sProductRef")))
+                        End If
                     End While
 
                 End Using
@@ -177,7 +179,7 @@ Namespace garvidex.Actinic.DAL
             dbConnection.Open()
 
             Using dbConnection
-                Dim dbCommand As New OdbcCommand("SELECT * FROM ProductProperties WHERE [sProdRef] = ? AND nType = " & nType & " ORDER BY nSequence ASC")
+                Dim dbCommand As New OdbcCommand("SELECT * FROM ProductProperties WHERE [sProductRef] = ? AND nType = " & nType & " ORDER BY nSequence ASC")
                 dbCommand.Connection = dbConnection
                 dbCommand.Parameters.Add("@sProdRef", OdbcType.VarChar)
                 dbCommand.Parameters("@sProdRef").Value = If(sProdRef, "")
@@ -405,7 +407,7 @@ Namespace garvidex.Actinic.DAL
                 dbCommand.Parameters.Add("@nParentPropertyID", OdbcType.Int)
                 dbCommand.Parameters("@nParentPropertyID").Value = aProductProperty.nParentPropertyID
 
-                dbCommand.Parameters.Add("@nValue3", OdbcType.Bit)
+                dbCommand.Parameters.Add("@nValue3", OdbcType.Int)
                 dbCommand.Parameters("@nValue3").Value = aProductProperty.nValue3
 
                 dbCommand.Parameters.Add("@bFlag3", OdbcType.Bit)
@@ -509,9 +511,9 @@ Namespace garvidex.Actinic.DAL
 
                 strInsert = "INSERT INTO [ProductProperties] (nType,nPropertyID,nValue1,nValue2,nSequence,bFlag1,bFlag2,nSectionID,sStatus,nParentPropertyID,nValue3,bFlag3,bFlag4,sReportDescription,bFlag5,bFlag6,bFlag7,nValue4,nContentCategory,sString1,sString2,sString3,sString4,bFlag8"
 
-                ' This condition lists Catalog9, Catalog10 and Catalog11 only. It must match the
+                ' This condition lists Catalog9, Catalog10, Catalog11 and 2013. It must match the
                 ' one at the VALUES step, or the column count and value count differ.
-                If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Then
+                If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Or My.Settings.ActinicVersion = "2013" Then
                     strInsert = strInsert & ",bFlag9,bFlag10,bFlag11"
                 End If
 
@@ -547,7 +549,7 @@ Namespace garvidex.Actinic.DAL
 
                 ' Same condition as the column list above, so the three extra values appear only
                 ' when the three extra columns were named.
-                If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Then
+                If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Or My.Settings.ActinicVersion = "2013" Then
                     strInsert = strInsert & "," & (aProductProperty.bFlag9)
                     strInsert = strInsert & "," & (aProductProperty.bFlag10)
                     strInsert = strInsert & "," & (aProductProperty.bFlag11)
@@ -720,7 +722,7 @@ Namespace garvidex.Actinic.DAL
             ' GetOrdinal throws IndexOutOfRangeException for a column the result does not contain,
             ' so bFlag9 to bFlag11 are read only for these settings. For any other setting they
             ' keep their defaults.
-            If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Then
+            If My.Settings.ActinicVersion = "Catalog9" Or My.Settings.ActinicVersion = "Catalog10" Or My.Settings.ActinicVersion = "Catalog11" Or My.Settings.ActinicVersion = "2013" Then
                 If Not myDataRecord.IsDBNull(myDataRecord.GetOrdinal("bFlag9")) Then
                     aProductProperty.bFlag9 = CInt(myDataRecord.GetBoolean(myDataRecord.GetOrdinal("bFlag9")))
                 End If
