@@ -280,6 +280,9 @@ Public Class SetupInfoDB
         ' Assume failure.
         Insert = False
 
+        ' Get the new nID before this connection is opened
+        Dim nNewID As Integer = GetNewnID(myConnectionString)
+
         ' Open the connection
         myConnection.Open()
 
@@ -289,12 +292,12 @@ Public Class SetupInfoDB
                                     "sStatus)" & _
                                     "VALUES        (?, ?, ?, ?, ?, ?, ?)"
         ' nID is fetched from GetNewnID before the insert runs, through a second connection opened
-        ' while this one is already open. AddWithValue takes each ODBC type from the value, and
+        ' before this one is opened. AddWithValue takes each ODBC type from the value, and
         ' the values bind in the order added, which must match the column list.
         Dim myCommand As OdbcCommand = New OdbcCommand(mySQLString, myConnection)
 
         ' Setup and add Parameters
-        myCommand.Parameters.AddWithValue("@nID", GetNewnID(myConnectionString))
+        myCommand.Parameters.AddWithValue("@nID", nNewID)
         myCommand.Parameters.AddWithValue("@nVariableID", aSetupInfoRecord.nVariableID)
         myCommand.Parameters.AddWithValue("@nUseParentSetting", aSetupInfoRecord.nUseParentSetting)
         myCommand.Parameters.AddWithValue("@sValue", aSetupInfoRecord.sValue)
@@ -344,12 +347,15 @@ Public Class SetupInfoDB
 
         ' Read the highest Id from the Setup Info table
         Using myConnection
-            ' Only the first row of the descending sort is read. The table must hold at least one
-            ' row, and that row's nID must not be NULL, or reading the column throws.
+            ' Only the first row of the descending sort is read. An empty table gives 1. That
+            ' row's nID must not be NULL, or reading the column throws.
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader()
             Using myDataReader
-                myDataReader.Read()
-                nUDVID = CInt(myDataReader.Item("nID")) + 1
+                If myDataReader.Read() Then
+                    nUDVID = CInt(myDataReader.Item("nID")) + 1
+                Else
+                    nUDVID = 1
+                End If
             End Using
             myDataReader.Close()
         End Using
