@@ -83,6 +83,12 @@ Public Class ImportTests
 
         ' Two rows report 0 and 50 to the popup's own bar.
         Assert.Equal(50, popup.ProgressBar1.Value)
+
+        ' A catalogue with no user-defined properties yet takes the first ones, from nID 1.
+        site = NewSite()
+        site.Exec("DELETE FROM UserDefinedProperties")
+        Assert.Equal("Success", Import(WriteCsv(site, ProductRow("B1", "1"))))
+        Assert.Equal("1|26", site.Scalar("SELECT MIN(nID) || '|' || COUNT(*) FROM UserDefinedProperties"))
     End Sub
 
     <Fact>

@@ -433,6 +433,8 @@ Public Class UserDefinedpropertyDB
         ' Assume failure.
         Insert = False
 
+        Dim newnID As Integer = GetNewnID(myConnectionString)
+
         ' Open the connection
         myConnection.Open()
 
@@ -447,7 +449,7 @@ Public Class UserDefinedpropertyDB
         Dim myCommand As OdbcCommand = New OdbcCommand(mySQLString, myConnection)
 
         ' Setup and add Parameters
-        myCommand.Parameters.AddWithValue("@nID", GetNewnID(myConnectionString))
+        myCommand.Parameters.AddWithValue("@nID", newnID)
         myCommand.Parameters.AddWithValue("@nVariableID", aUserDefinedProperty.nVariableID)
         myCommand.Parameters.AddWithValue("@nUseParentSetting", aUserDefinedProperty.nUseParentSetting)
         myCommand.Parameters.AddWithValue("@sValue", aUserDefinedProperty.sValue)
@@ -498,12 +500,16 @@ Public Class UserDefinedpropertyDB
 
         ' Read the highest Id from the User Defined Properties table
         Using myConnection
-            ' Only the first row of the descending sort is read. The table must hold at least one
-            ' row, and that row's nID must not be NULL, or reading the column throws.
+            ' Only the first row of the descending sort is read. An empty table gives 1, since an
+            ' nId of 0 marks a property not yet stored. A NULL nID in that row throws when the
+            ' column is read.
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader()
             Using myDataReader
-                myDataReader.Read()
-                nUDVID = CInt(myDataReader.Item("nID")) + 1
+                If myDataReader.Read() Then
+                    nUDVID = CInt(myDataReader.Item("nID")) + 1
+                Else
+                    nUDVID = 1
+                End If
             End Using
             myDataReader.Close()
         End Using
