@@ -19,7 +19,7 @@ Public Class garvidexPromotionForm
         Dim arg As String
         For Each arg In myargs
             ' Expects /u=path. The switch name is matched case-insensitively.
-            If arg.Split("=")(0).ToLower = "/u" Then
+            If arg.Split("=")(0).ToLower = "/u" AndAlso arg.Split("=").Length > 1 Then
                 ' Only the text between the first and second '=' is used as the file path.
                 Dim upgradefile As String = arg.Split("=")(1)
                 'This file has to run in a different process (as this app is locked)
