@@ -629,7 +629,7 @@ Public Class OrderDB
 
     ''' <summary>
     ''' Reads only the first row of the descending sort, so the result is the current maximum plus
-    ''' one. An empty table leaves Read returning False, and the column read then throws.
+    ''' one. An empty table gives 1.
     ''' </summary>
     Public Shared Function GetNextOrderID(ByVal myConnectionString As String) As Integer
 
@@ -647,9 +647,11 @@ Public Class OrderDB
 
             Using myDataReader
 
-                myDataReader.Read()
-
-                Result = CInt(myDataReader("Order Sequence Number")) + 1
+                If myDataReader.Read() Then
+                    Result = CInt(myDataReader("Order Sequence Number")) + 1
+                Else
+                    Result = 1
+                End If
 
             End Using
             myDataReader.Close()
@@ -661,8 +663,8 @@ Public Class OrderDB
     End Function
 
     ''' <summary>
-    ''' Returns the current maximum [Order Sequence Number] without adding 1. Like GetNextOrderID,
-    ''' it throws on an empty table.
+    ''' Returns the current maximum [Order Sequence Number] without adding 1. It throws on an empty
+    ''' table.
     ''' </summary>
     Public Shared Function GetMostRecentOrderID(ByVal myConnectionString As String) As Integer
 

@@ -163,8 +163,8 @@ Public Class PersonDB
 
         Dim insertedRows As Integer = 0
 
-        ' This runs on its own connection before this one opens. On an empty Person table it
-        ' throws, so Insert fails before any command is built.
+        ' This runs on its own connection before this one opens. The new person is stored
+        ' under this ContactID.
         Dim nextPerson As Integer = PersonDB.GetNextPersonID(myConnectionString)
         myConnection.Open()
         Using myConnection
@@ -200,7 +200,7 @@ Public Class PersonDB
             param.Value = aPerson.Website
 
             param = myCommand.Parameters.Add("@ContactID", System.Data.Odbc.OdbcType.VarChar)
-            param.Value = aPerson.ContactID
+            param.Value = nextPerson
 
             param = myCommand.Parameters.Add("@Address Country", System.Data.Odbc.OdbcType.VarChar)
             param.Value = aPerson.AddressCountry
@@ -253,8 +253,8 @@ Public Class PersonDB
 
     ''' <summary>
     ''' Returns the highest ContactID plus one, taken from the first row of a descending sort. With
-    ''' ContactIDs 3, 17 and 41 it returns 42. The starting -1 is never returned: an empty table
-    ''' makes the Item read throw, and CInt throws if the first row's ContactID is NULL.
+    ''' ContactIDs 3, 17 and 41 it returns 42. An empty table gives 1, and CInt throws if the first
+    ''' row's ContactID is NULL.
     ''' </summary>
     Public Shared Function GetNextPersonID(ByVal myConnectionString As String) As Integer
         Dim ret As Integer = -1
@@ -267,8 +267,11 @@ Public Class PersonDB
             myCommand.Connection = myConnection
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader
             Using myDataReader
-                myDataReader.Read()
-                ret = CInt(myDataReader.Item("ContactID")) + 1
+                If myDataReader.Read() Then
+                    ret = CInt(myDataReader.Item("ContactID")) + 1
+                Else
+                    ret = 1
+                End If
 
             End Using
             myDataReader.Close()
