@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' Issue 5: the stock search, upsell marketing, statistics, registry test and example windows, each
+' The stock search, upsell marketing, statistics, registry test and example windows, each
 ' job from its control to a made site's catalogue and back.
 Public Class CatalogueSearchTests
 
@@ -80,7 +80,7 @@ Public Class CatalogueSearchTests
     End Function
 #End Region
 
-#Region "1. SellerDeckStockReporter"
+#Region "SellerDeckStockReporter"
     Private Shared Function Refs(ByVal form As SellerDeckStockReporter) As String
         Return String.Join(",", form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(s) s, StringComparer.Ordinal))
     End Function
@@ -215,7 +215,7 @@ Public Class CatalogueSearchTests
     End Sub
 #End Region
 
-#Region "2. SellerDeckUpsellMarketing"
+#Region "SellerDeckUpsellMarketing"
     Private Shared Sub Check(ByVal tree As TreeView, ByVal ParamArray names() As String)
         For Each name As String In names
             tree.Nodes.Find(name, True)(0).Checked = True
@@ -306,7 +306,7 @@ Public Class CatalogueSearchTests
     End Sub
 #End Region
 
-#Region "3. SellerDeckStatCounter"
+#Region "SellerDeckStatCounter"
     <Fact>
     Public Sub StatCounterShowsTheCatalogueCountsAndHelpShowsTheGuide()
         Dim site As TestSite = Shop()
@@ -349,7 +349,7 @@ Public Class CatalogueSearchTests
     End Sub
 #End Region
 
-#Region "4. TestForm, 5. Example"
+#Region "TestForm, Example"
     <Fact>
     Public Sub TestFormListsVersionsAndSitesByNameAndItsWorkerRunsTestProduct()
         Dim site As TestSite = Shop()

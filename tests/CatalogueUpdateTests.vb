@@ -3,7 +3,7 @@ Imports System.Data.Odbc
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' Issue 5: catalogue tools, each job through its form and the routine Process runs, against a made site.
+' Catalogue tools, each job through its form and the routine Process runs, against a made site.
 Public Class CatalogueUpdateTests
 
 #Region "Helpers"
@@ -57,7 +57,7 @@ Public Class CatalogueUpdateTests
     End Function
 #End Region
 
-#Region "1. LayoutSelectorForm"
+#Region "LayoutSelectorForm"
     <Fact>
     Public Sub LayoutSelectorResetsProductLayoutsAndCopiesDescriptionsToDuplicates()
         Dim site As New TestSite
@@ -101,7 +101,7 @@ Public Class CatalogueUpdateTests
     End Sub
 #End Region
 
-#Region "2. JalneVexWorker"
+#Region "JalneVexWorker"
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
@@ -140,7 +140,7 @@ Public Class CatalogueUpdateTests
     End Sub
 #End Region
 
-#Region "3. SSPMover, SSPMetaDataCopier, SingleProductPageSetter, SellerDeckTraddeOrderingTool, LanbeMex"
+#Region "SSPMover, SSPMetaDataCopier, SingleProductPageSetter, SellerDeckTraddeOrderingTool, LanbeMex"
     <Fact>
     Public Sub SPPMoverMovesProductsUpAndHidesTheirSection()
         Dim site As New TestSite

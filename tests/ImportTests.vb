@@ -2,7 +2,7 @@ Imports System.Data.Odbc
 Imports System.IO
 Imports System.Windows.Forms
 
-' Issue 6: imports and bulk updates, each job through its form and routine against a made site.
+' Imports and bulk updates, each job through its form and routine against a made site.
 Public Class ImportTests
 
 #Region "Helpers"
@@ -60,7 +60,7 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "1. ActinicImporterForm"
+#Region "ActinicImporterForm"
     <Fact>
     Public Sub ImportBuildsSectionsProductsAndPropertiesWithProgressInThePopup()
         Dim site As TestSite = NewSite()
@@ -194,7 +194,7 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "2. SellerDeckSpreadSheetImporter"
+#Region "SellerDeckSpreadSheetImporter"
     Private Shared Function SpreadSheetForm(ByVal site As TestSite) As SellerDeckSpreadSheetImporter
         Dim form As New SellerDeckSpreadSheetImporter
         form.Show() ' Load fills the price band boxes (2 and 3)
@@ -250,7 +250,7 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "3. SellerDeckGoogleBaseTool"
+#Region "SellerDeckGoogleBaseTool"
     <Fact>
     Public Sub VariableUpdaterWritesTheChosenVariablesAndCountsCodesNotFound()
         Dim site As TestSite = NewSite()
@@ -293,7 +293,7 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "4. BarCodeUpdater"
+#Region "BarCodeUpdater"
     <Fact>
     Public Sub EanUpdateWritesTheEanVariableAndCountsCodesNotFound()
         Dim site As TestSite = NewSite()
@@ -321,7 +321,7 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "5. MainForm"
+#Region "MainForm"
     <Fact>
     Public Sub ProcessListsTheReferencesFoundInBothDatabasesAndTheirCount()
         Dim first As TestSite = NewSite()

@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
 
-' Issue 7: the tools' shell (site choice, settings, About, Process/Cancel), the CyviTia order
+' The tools' shell (site choice, settings, About, Process/Cancel), the CyviTia order
 ' reports, the Settings form, the WorldShip add-on and the promotion window, against made sites.
 Public Class OrderAndShellTests
 

@@ -8,13 +8,12 @@ Namespace garvidex.Actinic.BOL
 Public Class OrderDetailList
 Inherits Generic.List(Of OrderDetail)
 
-#Region "New code added to value important properties as part of #181 bug fixes"
+#Region "Predicates"
 
 #Region "Order Detail"
     ''' <summary>
     ''' Predicator Class for Order Detail ID match
     ''' </summary>
-    ''' <remarks>NB#181</remarks>
     Class OrderDetailPredicateClass
         ''' <summary>
         ''' Holds the ID given to the constructor. Pass PredicateFunction to Find or FindAll to
@@ -38,7 +37,6 @@ Inherits Generic.List(Of OrderDetail)
     ''' <summary>
     ''' Predicator Class for Order Detail Component Parent ID
     ''' </summary>
-    ''' <remarks>NB#181</remarks>
     Class OrderDetailComponentMatchPredicateClass
         ''' <summary>
         ''' Selects every detail whose nComponentParentID equals the given value, so FindAll can
