@@ -218,23 +218,23 @@ Namespace garvidex.Actinic.BLL
         End Sub
 
         Private Sub LoadComponents(ByVal Conn As String)
-            _components = ProductPropertyManager.GetListBynType(Conn, 5)
+            _components = ProductPropertyManager.GetListBynType(Conn, ProductPropertyType.Component)
         End Sub
 
         Private Sub LoadAttributes(ByVal Conn As String)
-            _attributes = ProductPropertyManager.GetListBynType(Conn, 6)
+            _attributes = ProductPropertyManager.GetListBynType(Conn, ProductPropertyType.Attribute)
         End Sub
 
         Private Sub LoadChoices(ByVal Conn As String)
-            _choices = ProductPropertyManager.GetListBynType(Conn, 7)
+            _choices = ProductPropertyManager.GetListBynType(Conn, ProductPropertyType.Choice)
         End Sub
 
         Private Sub LoadPermutations(ByVal Conn As String)
-            _permutations = ProductPropertyManager.GetListBynType(Conn, 8)
+            _permutations = ProductPropertyManager.GetListBynType(Conn, ProductPropertyType.Permutation)
         End Sub
 
         Private Sub LoadProductPricing(ByVal Conn As String)
-            _productPricings = ProductPropertyManager.GetListBynType(Conn, 4)
+            _productPricings = ProductPropertyManager.GetListBynType(Conn, ProductPropertyType.ProductPricing)
         End Sub
 
         ''' <summary>

@@ -44,7 +44,7 @@ Public Class ProductManager
     Public Shared Function GetProductListOfProductsWithPermutations(ByVal myConnectionString As String) As ProductList
         Dim newList As New ProductList
         Dim prodRefList As List(Of String)
-        prodRefList = ProductPropertyDB.GetProdRefListBynType(myConnectionString, 8)
+        prodRefList = ProductPropertyDB.GetProdRefListBynType(myConnectionString, ProductPropertyType.Permutation)
 
 
         newList = ProductDB.GetProductByProdRefString(myConnectionString, prodRefList)
