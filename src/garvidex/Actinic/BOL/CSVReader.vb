@@ -92,7 +92,6 @@ Public Class CSVReader
                     strLine = oReader.ReadLine()
                 End While
 
-                oReader.Close()
             End Using
             Return dt
         Catch ex As Exception
