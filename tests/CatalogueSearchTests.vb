@@ -178,23 +178,24 @@ Public Class CatalogueSearchTests
                 column.DefaultCellStyle.Font = form.DataGridView1.Font
                 column.DefaultCellStyle.ForeColor = Drawing.Color.Black
             Next
-            Using page As New Drawing.Bitmap(850, 1100), g As Drawing.Graphics = Drawing.Graphics.FromImage(page)
-                g.Clear(Drawing.Color.White)
-                Dim e As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 650, 900), New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
-                Run(form, "PrintDocument1_BeginPrint", form.PrintDocument1, New Drawing.Printing.PrintEventArgs())
-                Run(form, "PrintDocument1_PrintPage", form.PrintDocument1, e)
-                Assert.False(e.HasMorePages)
+            ' Draws a new job's first page within the margins on a white page; True when more
+            ' pages follow.
+            Dim printFirstPage = Function(page As Drawing.Bitmap, margins As Drawing.Rectangle) As Boolean
+                                     Using g As Drawing.Graphics = Drawing.Graphics.FromImage(page)
+                                         g.Clear(Drawing.Color.White)
+                                         Dim e As New Drawing.Printing.PrintPageEventArgs(g, margins, New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
+                                         Run(form, "PrintDocument1_BeginPrint", form.PrintDocument1, New Drawing.Printing.PrintEventArgs())
+                                         Run(form, "PrintDocument1_PrintPage", form.PrintDocument1, e)
+                                         Return e.HasMorePages
+                                     End Using
+                                 End Function
+            Using page As New Drawing.Bitmap(850, 1100)
+                Assert.False(printFirstPage(page, New Drawing.Rectangle(100, 100, 650, 900)))
                 ' The left border runs down past the header row through the three rows.
                 Assert.NotEqual(Drawing.Color.White.ToArgb, page.GetPixel(100, 180).ToArgb)
-            End Using
-            ' A second job on a short page with a new left margin: the columns are laid out
-            ' again there, and the page ends before a row would cross the bottom margin (160).
-            Using page As New Drawing.Bitmap(850, 1100), g As Drawing.Graphics = Drawing.Graphics.FromImage(page)
-                g.Clear(Drawing.Color.White)
-                Dim e As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 100, 650, 60), New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
-                Run(form, "PrintDocument1_BeginPrint", form.PrintDocument1, New Drawing.Printing.PrintEventArgs())
-                Run(form, "PrintDocument1_PrintPage", form.PrintDocument1, e)
-                Assert.True(e.HasMorePages)
+                ' A second job on a short page with a new left margin: the columns are laid out
+                ' again there, and the page ends before a row would cross the bottom margin (160).
+                Assert.True(printFirstPage(page, New Drawing.Rectangle(50, 100, 650, 60)))
                 Assert.NotEqual(Drawing.Color.White.ToArgb, page.GetPixel(50, 110).ToArgb)
                 Assert.Equal(Drawing.Color.White.ToArgb, page.GetPixel(50, 162).ToArgb)
             End Using
