@@ -97,10 +97,8 @@ Public Class SellerDeckWorldShipAddon
         If SellerDeckSiteSelector.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Here the setting holds a folder, and the catalogue file name is appended to it.
             myDatabaseManager = New DatabaseManager(My.Settings.DatabaseFile.ToString & "\ActinicCatalog.mdb")
-            ' Does the database exist?
+            ' Does the database exist? CheckDatabase raises DatabaseSelected only when it connects.
             CheckDatabase()
-
-            RaiseDataBaseSelectedEvent()
         End If
     End Sub
 

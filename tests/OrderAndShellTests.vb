@@ -70,6 +70,16 @@ Public Class OrderAndShellTests
         End Using
     End Sub
 
+    '''<summary>Clicks the given Choose Site item and chooses the site at folder in the selector.</summary>
+    Private Shared Sub ChooseSite(ByVal item As ToolStripMenuItem, ByVal folder As String)
+        WhileModal(Sub() item.PerformClick(),
+                   Sub(box)
+                       Dim selector As SellerDeckSiteSelector = CType(box, SellerDeckSiteSelector)
+                       selector.cbSites.SelectedItem = selector.cbSites.Items.Cast(Of ActinicSite).First(Function(s) s.SiteFolder = folder)
+                       selector.OK_Button.PerformClick()
+                   End Sub)
+    End Sub
+
     Private Shared Sub CallPrivate(ByVal target As Object, ByVal method As String)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
     End Sub
@@ -104,12 +114,7 @@ Public Class OrderAndShellTests
         Saved.DatabaseFile = "C:\"
         Dim tool As ActinicForm = Shown(New ActinicForm)
         Assert.False(tool.btnProcess.Enabled) ' no saved site
-        WhileModal(Sub() tool.SelectActinicDatabasesToolStripMenuItem.PerformClick(),
-                   Sub(box)
-                       Dim selector As SellerDeckSiteSelector = CType(box, SellerDeckSiteSelector)
-                       selector.cbSites.SelectedItem = selector.cbSites.Items.Cast(Of ActinicSite).First(Function(s) s.SiteFolder = site.Folder)
-                       selector.OK_Button.PerformClick()
-                   End Sub)
+        ChooseSite(tool.SelectActinicDatabasesToolStripMenuItem, site.Folder)
         Assert.Equal({site.Folder, "True"}, {tool.lblDatabasePath.Text, CStr(tool.btnProcess.Enabled)})
         Assert.True(tool.myDatabaseManager.CheckDatabaseConnection())
         Saved.DatabaseFile = "C:\"
@@ -243,12 +248,17 @@ Public Class OrderAndShellTests
 #Region "Rules"
     <Fact>
     Public Sub ASavedSiteThatIsGoneSaysSoAndLeavesProcessOff()
+        Dim gone As New TestSite
+        IO.File.Delete(IO.Path.Combine(gone.Folder, "ActinicCatalog.mdb"))
         Saved.DatabaseFile = IO.Path.Combine(IO.Path.GetTempPath(), "no-such-site-" & Guid.NewGuid.ToString("N"))
         Dim tool As ActinicForm = Shown(New ActinicForm)
         Assert.False(tool.btnProcess.Enabled)
         Assert.Contains("problem connecting", tool.lblResults.Text)
         Dim addon As SellerDeckWorldShipAddon = Shown(New SellerDeckWorldShipAddon)
         Assert.Equal({"Not Connected", "False"}, {addon.lblConnectionStatus.Text, CStr(addon.btnStart.Enabled)})
+        ' Choosing a site whose catalogue won't open leaves the timer and Stop off.
+        ChooseSite(addon.ChooseDatabaseToolStripMenuItem, gone.Folder)
+        Assert.Equal({"Not Connected", "False", "False"}, {addon.lblConnectionStatus.Text, CStr(addon.Timer1.Enabled), CStr(addon.btnStop.Enabled)})
         tool.Close() : addon.Close()
     End Sub
 
