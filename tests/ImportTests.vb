@@ -89,6 +89,11 @@ Public Class ImportTests
         site.Exec("DELETE FROM UserDefinedProperties")
         Assert.Equal("Success", Import(WriteCsv(site, ProductRow("B1", "1"))))
         Assert.Equal("1|26", site.Scalar("SELECT MIN(nID) || '|' || COUNT(*) FROM UserDefinedProperties"))
+
+        ' A quoted description keeps its comma; a short row and a blank last line are passed over.
+        site = NewSite()
+        Assert.Equal("Success", Import(WriteCsv(site, ProductRow("B1", "1").Replace("About B1", """About, B1"""), "Shoes,Men", "")))
+        Assert.Equal("1|1|About, B1|Full B1", site.Scalar("SELECT COUNT(*) || '|' || Price || '|' || [Short description] || '|' || [Full description] FROM Product"))
     End Sub
 
     <Fact>

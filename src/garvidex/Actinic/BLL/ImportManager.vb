@@ -63,22 +63,23 @@ Namespace garvidex.Actinic.BLL
         End Function
 
         ''' <summary>
-        ''' Skips the first line as the header and splits on every comma without handling quotes, so
-        ''' a quoted field that contains a comma shifts all later columns. An empty file gives an
-        ''' empty list.
+        ''' Skips the first line as the header and splits the rest on commas, keeping a quoted field
+        ''' that contains a comma whole. Blank lines are passed over. An empty file gives an empty
+        ''' list.
         ''' </summary>
         Public Shared Function ConvertCSVToArray(ByVal CSVFile As String) As ArrayList
             'gateway to convert a csv file into an array
             ConvertCSVToArray = New ArrayList
-            Dim objReader As System.IO.StreamReader
-            objReader = New System.IO.StreamReader(CSVFile)
+            Dim objReader As FileIO.TextFieldParser
+            objReader = New FileIO.TextFieldParser(CSVFile)
+            objReader.SetDelimiters(",")
+            objReader.TrimWhiteSpace = False
             Dim strLine As String
             Dim myArray() As String
             strLine = objReader.ReadLine 'skip first row as it contains the headers
 
-            Do While Not objReader.EndOfStream
-                strLine = objReader.ReadLine
-                myArray = strLine.Split(",")
+            Do While Not objReader.EndOfData
+                myArray = objReader.ReadFields
                 ConvertCSVToArray.Add(myArray)
             Loop
             Return ConvertCSVToArray
@@ -87,18 +88,20 @@ Namespace garvidex.Actinic.BLL
         Public Shared Function ConvertXLSToArray(ByVal CLSFile As String) As ArrayList
             ConvertXLSToArray = New ArrayList
             Dim myFile As String
-            myFile = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\ExcelData1.xls;Extended Properties=""Excel 8.0;HDR=YES"""
+            myFile = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & CLSFile & ";Extended Properties=""Excel 8.0;HDR=YES"""
             Dim objConn As New OleDbConnection(myFile)
             objConn.Open()
 
             Dim objCmdSelect As New OleDbCommand("Select * From [Sheet1$]", objConn) ' use the [] to surround the "Sheet1$"
             Dim objDR As OleDbDataReader = objCmdSelect.ExecuteReader()
 
-            Dim row As DataRow
+            ' Each record becomes a string array, as ConvertCSVToArray gives; an empty cell gives "".
             While objDR.Read()
-                For Each row In objDR
-                    ConvertXLSToArray.Add(row.ItemArray)
+                Dim row(objDR.FieldCount - 1) As String
+                For i As Integer = 0 To objDR.FieldCount - 1
+                    row(i) = objDR(i).ToString
                 Next
+                ConvertXLSToArray.Add(row)
             End While
 
             objDR.Close()
@@ -108,15 +111,16 @@ Namespace garvidex.Actinic.BLL
         End Function
 
         ''' <summary>
-        ''' Each row needs at least 38 fields (indexes 0 to 37). Rows with an empty column 1 are
-        ''' skipped but still count toward progress, which goes to mainForm's worker (the popup).
+        ''' Each row needs at least 38 fields (indexes 0 to 37). Shorter rows and rows with an empty
+        ''' column 1 are skipped but still count toward progress, which goes to mainForm's worker (the
+        ''' popup).
         ''' </summary>
         Public Shared Sub ConvertArrayToProductList(ByVal myConnectionstring As String, ByVal anArrayList As ArrayList, ByVal mainForm As ActinicImporterModalPopupProgressForm)
 
             Dim fCount As Integer = 0
 
             For Each myArray() As String In anArrayList
-                If myArray(1) <> "" Then
+                If myArray.Length > 37 AndAlso myArray(1) <> "" Then
                     Dim aProduct As New Product
 
                     Dim aSection As New Section
