@@ -220,14 +220,16 @@ Public Class ImportTests
         Dim form As SellerDeckSpreadSheetImporter = SpreadSheetForm(site)
         form.cbPrice3.SelectedItem = 5
         form.cbNewProducts.Checked = True
-        ' Three products and three grid rows: progress stays within the bar's 0-100.
+        ' Cleared cells (DBNull) after a filled row give 0, not that row's prices.
+        SetRow(form.DataGridView1, "P2", "503", DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value, DBNull.Value)
+        ' Three products and four grid rows: progress stays within the bar's 0-100.
         Dim result As String = CustomisedManager.CalvoLinProcess(form)
         form.Close()
 
-        Assert.EndsWith(vbCrLf & "There have been 1 products updated" & vbCrLf & "There have been 2 price bands updated" &
+        Assert.EndsWith(vbCrLf & "There have been 2 products updated" & vbCrLf & "There have been 4 price bands updated" &
                         vbCrLf & "There have been 1 new products" & vbCrLf & "There have been 2 new prices", result)
-        Assert.Equal("999;450", site.Scalar("SELECT group_concat(Price, ';') FROM (SELECT Price FROM Product WHERE [Product Reference] IN ('P1', 'N1') ORDER BY [Product Reference] DESC)"))
-        Assert.Equal("N1:4:2:400;N1:4:5:300;P1:4:2:850;P1:4:5:725", site.Scalar(
+        Assert.Equal("0;999;450", site.Scalar("SELECT group_concat(Price, ';') FROM (SELECT Price FROM Product WHERE [Product Reference] IN ('P2', 'P1', 'N1') ORDER BY [Product Reference] DESC)"))
+        Assert.Equal("N1:4:2:400;N1:4:5:300;P1:4:2:850;P1:4:5:725;P2:4:2:0;P2:4:5:0", site.Scalar(
             "SELECT group_concat(x, ';') FROM (SELECT sProductRef || ':' || nType || ':' || nValue1 || ':' || nValue2 AS x FROM ProductProperties ORDER BY x)"))
     End Sub
 
@@ -312,6 +314,7 @@ Public Class ImportTests
         SetRow(form.DataGridView1, "P1", "5012345678900")
         SetRow(form.DataGridView1, "ZZ", "123")
         SetRow(form.DataGridView1, "P2", "5000000000002")
+        SetRow(form.DataGridView1, "P1", DBNull.Value) ' a cleared EAN: skipped, not the row above's
         SetRow(form.DataGridView1, "P3", "")
         form.nVariableID = CInt(form.cbVariable.SelectedValue) ' as Process sets it
         Dim result As String = CustomisedManager.EANUpdate(form)

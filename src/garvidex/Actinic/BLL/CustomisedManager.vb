@@ -1079,13 +1079,13 @@ Public Class CustomisedManager
   For Each row As DataGridViewRow In myForm.DataGridView1.Rows
    IsnewProductCreated = False
    'just get prodref, price, qty
-   If Not IsDBNull(row.Cells.Item(0).Value) Then prodRef = CStr(row.Cells.Item(0).Value)
-   If Not IsDBNull(row.Cells.Item(1).Value) Then eANCode = CStr(row.Cells.Item(1).Value)
-   If Not IsDBNull(row.Cells.Item(2).Value) Then prodDescription = CStr(row.Cells.Item(2).Value)
-   If Not IsDBNull(row.Cells.Item(3).Value) Then iPrice = CDec(row.Cells.Item(3).Value)
-   If Not IsDBNull(row.Cells.Item(4).Value) Then price2 = CDec(row.Cells.Item(4).Value)
-   If Not IsDBNull(row.Cells.Item(5).Value) Then price3 = CDec(row.Cells.Item(5).Value)
-   If Not IsDBNull(row.Cells.Item(6).Value) Then itemCode = CStr(row.Cells.Item(6).Value)
+   prodRef = If(IsDBNull(row.Cells.Item(0).Value), String.Empty, CStr(row.Cells.Item(0).Value))
+   eANCode = If(IsDBNull(row.Cells.Item(1).Value), String.Empty, CStr(row.Cells.Item(1).Value))
+   prodDescription = If(IsDBNull(row.Cells.Item(2).Value), String.Empty, CStr(row.Cells.Item(2).Value))
+   iPrice = If(IsDBNull(row.Cells.Item(3).Value), 0, CDec(row.Cells.Item(3).Value))
+   price2 = If(IsDBNull(row.Cells.Item(4).Value), 0, CDec(row.Cells.Item(4).Value))
+   price3 = If(IsDBNull(row.Cells.Item(5).Value), 0, CDec(row.Cells.Item(5).Value))
+   itemCode = If(IsDBNull(row.Cells.Item(6).Value), String.Empty, CStr(row.Cells.Item(6).Value))
 
    ' now we can compare the result to the productList
 
@@ -1282,9 +1282,9 @@ Public Class CustomisedManager
 
   For Each row As DataGridViewRow In myForm.DataGridView1.Rows
    flagUPD = False
-   ' As in the other grid imports, a DBNull cell keeps the previous row's value.
-   If Not IsDBNull(row.Cells.Item(0).Value) Then prodcode = Trim(CStr(row.Cells.Item(0).Value))
-   If Not IsDBNull(row.Cells.Item(1).Value) Then eANCode = Trim(CStr(row.Cells.Item(1).Value))
+   ' A DBNull cell gives an empty value, not the previous row's.
+   prodcode = If(IsDBNull(row.Cells.Item(0).Value), String.Empty, Trim(CStr(row.Cells.Item(0).Value)))
+   eANCode = If(IsDBNull(row.Cells.Item(1).Value), String.Empty, Trim(CStr(row.Cells.Item(1).Value)))
 
    ' Rows missing a code or an EAN are skipped and counted neither as processed nor as lost.
    If (Not eANCode = "") And (Not prodcode = "") Then
