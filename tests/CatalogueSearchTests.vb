@@ -268,6 +268,18 @@ Public Class CatalogueSearchTests
     End Sub
 
     <Fact>
+    Public Sub ASetupRecordIsInsertedAndUpdatedInItsOwnColumns()
+        Dim site As TestSite = Shop()
+        Dim conn As String = site.Manager.ConnString
+        Assert.True(SetupInfoDB.Insert(conn, New SetupInfoRecord With {.nGroupID = 3, .sName = "nUpsellRows", .nType = 1, .sData = "5", .sLargeData = "", .dMin = 1, .dMax = 9}))
+        Dim stored As SetupInfoRecord = SetupInfoManager.GetSetupinfoByName(conn, "nUpsellRows")
+        Assert.Equal("227|3|1|5|1|9", String.Join("|", stored.nID, stored.nGroupID, stored.nType, stored.sData, stored.dMin, stored.dMax))
+        stored.sData = "7"
+        Assert.True(SetupInfoDB.Update(conn, stored))
+        Assert.Equal("7", SetupInfoManager.GetSetupinfoByName(conn, "nUpsellRows").sData)
+    End Sub
+
+    <Fact>
     Public Sub AppendContinuesEachTargetsOrderAndClearReplacesOnlyTheTargetsLinks()
         Dim site As TestSite = Shop()
         ' SH-01 already has one link; HAT-01, the product assigned, has links of its own.

@@ -206,7 +206,7 @@ Public Class SetupInfoDB
     End Function
 
     ' Method to update a particular SetupInfoRecord
-    Public Shared Function Update(ByVal myConnectionString As String, ByVal aSetupInfoRecord As UserDefinedProperty) As Boolean
+    Public Shared Function Update(ByVal myConnectionString As String, ByVal aSetupInfoRecord As SetupInfoRecord) As Boolean
         ' define the Connection
         Dim myConnection As New OdbcConnection(myConnectionString)
 
@@ -218,12 +218,13 @@ Public Class SetupInfoDB
 
         ' define the Command
         Dim mySQLString As String = "UPDATE SetupInfo SET " & _
-                                    " nVariableID = ?," & _
-                                    " nUseParentSetting = ?," & _
-                                    " sValue = ?," & _
-                                    " sContentID = ?," & _
-                                    " nContentLevel = ?," & _
-                                    " sStatus = ? WHERE (nID = ?)"
+                                    " nGroupID = ?," & _
+                                    " sName = ?," & _
+                                    " nType = ?," & _
+                                    " sData = ?," & _
+                                    " sLargeData = ?," & _
+                                    " dMin = ?," & _
+                                    " dMax = ? WHERE (nID = ?)"
 
         ' The Add calls must follow the order of the "?" markers, with nID last for the WHERE
         ' clause. Renaming a parameter changes nothing, but reordering the calls binds values to
@@ -231,23 +232,26 @@ Public Class SetupInfoDB
         Dim myCommand As OdbcCommand = New OdbcCommand(mySQLString, myConnection)
 
         ' Setup and add Parameters
-        myCommand.Parameters.Add("@nVariableID", Odbc.OdbcType.Int)
-        myCommand.Parameters("@nVariableID").Value = aSetupInfoRecord.nVariableID
+        myCommand.Parameters.Add("@nGroupID", Odbc.OdbcType.Int)
+        myCommand.Parameters("@nGroupID").Value = aSetupInfoRecord.nGroupID
 
-        myCommand.Parameters.Add("@nUseParentSetting", Odbc.OdbcType.Int)
-        myCommand.Parameters("@nUseParentSetting").Value = aSetupInfoRecord.nUseParentSetting
+        myCommand.Parameters.Add("@sName", Odbc.OdbcType.VarChar)
+        myCommand.Parameters("@sName").Value = aSetupInfoRecord.sName
 
-        myCommand.Parameters.Add("@sValue", Odbc.OdbcType.VarChar)
-        myCommand.Parameters("@sValue").Value = aSetupInfoRecord.sValue
+        myCommand.Parameters.Add("@nType", Odbc.OdbcType.Int)
+        myCommand.Parameters("@nType").Value = aSetupInfoRecord.nType
 
-        myCommand.Parameters.Add("@sContentID", Odbc.OdbcType.VarChar)
-        myCommand.Parameters("@sContentID").Value = aSetupInfoRecord.sContentID
+        myCommand.Parameters.Add("@sData", Odbc.OdbcType.VarChar)
+        myCommand.Parameters("@sData").Value = aSetupInfoRecord.sData
 
-        myCommand.Parameters.Add("@nContentLevel", Odbc.OdbcType.Int)
-        myCommand.Parameters("@nContentLevel").Value = aSetupInfoRecord.nContentLevel
+        myCommand.Parameters.Add("@sLargeData", Odbc.OdbcType.VarChar)
+        myCommand.Parameters("@sLargeData").Value = aSetupInfoRecord.sLargeData
 
-        myCommand.Parameters.Add("@sStatus", Odbc.OdbcType.VarChar)
-        myCommand.Parameters("@sStatus").Value = aSetupInfoRecord.sStatus
+        myCommand.Parameters.Add("@dMin", Odbc.OdbcType.Double)
+        myCommand.Parameters("@dMin").Value = aSetupInfoRecord.dMin
+
+        myCommand.Parameters.Add("@dMax", Odbc.OdbcType.Double)
+        myCommand.Parameters("@dMax").Value = aSetupInfoRecord.dMax
 
         myCommand.Parameters.Add("@nID", Odbc.OdbcType.Int)
         myCommand.Parameters("@nID").Value = aSetupInfoRecord.nId
@@ -273,7 +277,7 @@ Public Class SetupInfoDB
     End Function
 
     ' Method to insert a particular SetupInfoRecord
-    Public Shared Function Insert(ByVal myConnectionString As String, ByVal aSetupInfoRecord As UserDefinedProperty) As Boolean
+    Public Shared Function Insert(ByVal myConnectionString As String, ByVal aSetupInfoRecord As SetupInfoRecord) As Boolean
         ' define the Connection
         Dim myConnection As New OdbcConnection(myConnectionString)
 
@@ -288,9 +292,9 @@ Public Class SetupInfoDB
 
         ' define the Command
         Dim mySQLString As String = "INSERT INTO SetupInfo" & _
-                                    "(nID, nVariableID, nUseParentSetting, sValue, sContentID, nContentLevel, " & _
-                                    "sStatus)" & _
-                                    "VALUES        (?, ?, ?, ?, ?, ?, ?)"
+                                    "(nID, nGroupID, sName, nType, sData, sLargeData, " & _
+                                    "dMin, dMax)" & _
+                                    "VALUES        (?, ?, ?, ?, ?, ?, ?, ?)"
         ' nID is fetched from GetNewnID before the insert runs, through a second connection opened
         ' before this one is opened. AddWithValue takes each ODBC type from the value, and
         ' the values bind in the order added, which must match the column list.
@@ -298,12 +302,13 @@ Public Class SetupInfoDB
 
         ' Setup and add Parameters
         myCommand.Parameters.AddWithValue("@nID", nNewID)
-        myCommand.Parameters.AddWithValue("@nVariableID", aSetupInfoRecord.nVariableID)
-        myCommand.Parameters.AddWithValue("@nUseParentSetting", aSetupInfoRecord.nUseParentSetting)
-        myCommand.Parameters.AddWithValue("@sValue", aSetupInfoRecord.sValue)
-        myCommand.Parameters.AddWithValue("@sContentID", aSetupInfoRecord.sContentID)
-        myCommand.Parameters.AddWithValue("@nContentLevel", aSetupInfoRecord.nContentLevel)
-        myCommand.Parameters.AddWithValue("@sStatus", aSetupInfoRecord.sStatus)
+        myCommand.Parameters.AddWithValue("@nGroupID", aSetupInfoRecord.nGroupID)
+        myCommand.Parameters.AddWithValue("@sName", aSetupInfoRecord.sName)
+        myCommand.Parameters.AddWithValue("@nType", aSetupInfoRecord.nType)
+        myCommand.Parameters.AddWithValue("@sData", aSetupInfoRecord.sData)
+        myCommand.Parameters.AddWithValue("@sLargeData", aSetupInfoRecord.sLargeData)
+        myCommand.Parameters.AddWithValue("@dMin", aSetupInfoRecord.dMin)
+        myCommand.Parameters.AddWithValue("@dMax", aSetupInfoRecord.dMax)
 
         Using myConnection
 
