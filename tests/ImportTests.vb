@@ -197,6 +197,28 @@ Public Class ImportTests
         Assert.Equal("New text", site.Scalar("SELECT sSectionDescription FROM [Catalog Section] WHERE nSectionID = 1"))
         Assert.Equal(2, SectionManager.Save(conn, New Section("Hats", 0, "")))
     End Sub
+
+    <Fact>
+    Public Sub APropertyListReportsAFailureBeforeItsLastItem()
+        Dim site As TestSite = NewSite()
+        site.Scalar("CREATE TRIGGER refuse BEFORE INSERT ON ProductProperties WHEN NEW.sProductRef = 'BAD' BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Dim list As New ProductPropertyList
+        list.Add(CustomisedManager.CreateNewProdPropForCalvolin("BAD", "Pen", "1", 2, 0, 0))
+        list.Add(CustomisedManager.CreateNewProdPropForCalvolin("P1", "Pen", "1", 2, 0, 0))
+        Assert.False(ProductPropertyManager.Insert(site.Manager.ConnString, list))
+        ' A property with no product reference fails its lookup, so Save gives False for it.
+        list(0) = CustomisedManager.CreateNewProdPropForCalvolin(Nothing, "Pen", "1", 3, 0, 0)
+        Assert.False(ProductPropertyManager.Save(site.Manager.ConnString, list))
+    End Sub
+
+    <Fact>
+    Public Sub CSVReaderSplitsOnTheDelimiterItIsGiven()
+        Dim file As String = Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"Ref;Price;Name", "P1;1250;Pen, blue"})
+        Dim table As DataTable = New CSVReader(file, ";", True).ReturnData(True)
+        Assert.Equal("Ref|Price|Name", String.Join("|", table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
+        Assert.Equal("P1|1250|Pen, blue", String.Join("|", table.Rows(0).ItemArray))
+    End Sub
 #End Region
 
 #Region "SellerDeckSpreadSheetImporter"

@@ -131,25 +131,26 @@ Public Class ProductPropertyManager
     End Function
 
     Public Shared Function Save(ByVal myConnectionString As String, ByVal aProductPropertyList As ProductPropertyList, Optional ByVal OverrideCheck As Boolean = False) As Boolean
-        Dim success As Boolean = False
+        Dim success As Boolean = aProductPropertyList.Count > 0
 
         For Each iprodProp As ProductProperty In aProductPropertyList
 
-            ' Only the last property's result is returned, so an earlier failure is hidden. An
-            ' empty list returns False.
-            success = Save(myConnectionString, iprodProp, OverrideCheck)
+            ' Every property is saved; one failure makes the result False. An empty list returns
+            ' False.
+            If Not Save(myConnectionString, iprodProp, OverrideCheck) Then success = False
 
         Next
         Return success
 
     End Function
     Public Shared Function Insert(ByVal myConnectionString As String, ByVal aProductPropertyList As ProductPropertyList) As Boolean
-        Dim success As Boolean = False
+        Dim success As Boolean = aProductPropertyList.Count > 0
 
         For Each iprodProp As ProductProperty In aProductPropertyList
 
-            ' Only the last insert's result is returned. An empty list returns False.
-            success = Insert(myConnectionString, iprodProp)
+            ' Every property is inserted; one failure makes the result False. An empty list
+            ' returns False.
+            If Not Insert(myConnectionString, iprodProp) Then success = False
 
         Next
         Return success

@@ -5,7 +5,7 @@ Imports Microsoft.VisualBasic
 
 Namespace garvidex.Actinic.BOL
 ''' <summary>
-''' Reads the whole file into a DataTable, splitting each line on commas.
+''' Reads the whole file into a DataTable, splitting each line on the delimiter it is given.
 ''' </summary>
 Public Class CSVReader
 
@@ -29,7 +29,7 @@ Public Class CSVReader
             oReader.Close()
             ' An empty file gives Nothing from ReadLine, so Split throws and the method returns
             ' Nothing.
-            Dim cols() As String = strColumnNames.Split(",")
+            Dim cols() As String = strColumnNames.Split(delim)
 
             ' If Not CSV has not column names then make fake names up
             If ColumnNames Then
@@ -83,12 +83,12 @@ Public Class CSVReader
                 Dim strLine As String = oReader.ReadLine()
 
                 While Not IsNothing(strLine)
-                    ' Quotes are removed before splitting, so a comma inside a quoted field still
+                    ' Quotes are removed before splitting, so a delimiter inside a quoted field still
                     ' splits it into two values.
                     strLine = strLine.Replace("""", "")
                     ' A line with more values than there are columns throws, and the whole call
                     ' returns Nothing.
-                    dt.Rows.Add(strLine.Split(","))
+                    dt.Rows.Add(strLine.Split(delim))
                     strLine = oReader.ReadLine()
                 End While
 
