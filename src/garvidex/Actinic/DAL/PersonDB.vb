@@ -281,7 +281,7 @@ Public Class PersonDB
 
     ''' <summary>
     ''' Returns the largest ContactID, found by sorting descending and reading the first row. With
-    ''' an empty table the Item read throws, so the starting -1 is never returned.
+    ''' an empty table there is no row, and -1 is returned.
     ''' </summary>
     Public Shared Function GetMostRecentPersonID(ByVal myConnectionString As String) As Integer
         Dim ret As Integer = -1
@@ -294,10 +294,11 @@ Public Class PersonDB
             myCommand.Connection = myConnection
             Dim myDataReader As OdbcDataReader = myCommand.ExecuteReader
             Using myDataReader
-                myDataReader.Read()
-                ' Item returns Object, which is converted to Integer at run time. The conversion
-                ' throws if the value is NULL or not numeric.
-                ret = myDataReader.Item("ContactID")
+                If myDataReader.Read() Then
+                    ' Item returns Object, which is converted to Integer at run time. The
+                    ' conversion throws if the value is NULL or not numeric.
+                    ret = myDataReader.Item("ContactID")
+                End If
 
             End Using
             myDataReader.Close()
