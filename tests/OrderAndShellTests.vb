@@ -70,7 +70,7 @@ Public Class OrderAndShellTests
         End Using
     End Sub
 
-    '''<summary>Clicks the given Choose Site item and chooses the site at folder in the selector.</summary>
+    ''' <summary>Clicks the given Choose Site item and chooses the site at folder in the selector.</summary>
     Private Shared Sub ChooseSite(ByVal item As ToolStripMenuItem, ByVal folder As String)
         WhileModal(Sub() item.PerformClick(),
                    Sub(box)
